@@ -1,0 +1,4 @@
+Partial Class frmDlgFakturace
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+End Class

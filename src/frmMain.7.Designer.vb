@@ -1,0 +1,50 @@
+Partial Class frmMain
+    Inherits DevComponents.DotNetBar.RibbonForm
+
+    Friend WithEvents styleManager As DevComponents.DotNetBar.StyleManager
+    Friend WithEvents cmdSetTheme As DevComponents.DotNetBar.Command
+    Friend WithEvents cmdBrowserToFile As DevComponents.DotNetBar.Command
+    Friend WithEvents cmdBrowserToWeb As DevComponents.DotNetBar.Command
+    Friend WithEvents ribbonTabGroup As DevComponents.DotNetBar.RibbonTabItemGroup
+    Friend WithEvents dlgOpenFile As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents panelWebBrowser As System.Windows.Forms.Panel
+    Friend WithEvents browserWeb As System.Windows.Forms.WebBrowser
+    Friend WithEvents tabLayout As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents data_7_2 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column127 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column128 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column129 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column130 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column131 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column132 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents data_7_1 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column121 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column122 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column123 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column124 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column125 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column126 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents data_6_2 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column115 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column116 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column117 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column118 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column119 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Column120 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents data_6_1 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column109 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column110 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column111 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column112 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column113 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Column114 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents data_5 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column103 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column104 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column105 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column106 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column107 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Column108 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents data_4_10 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column97 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmMain
+    Inherits DevComponents.DotNetBar.RibbonForm
+
+    Friend WithEvents Column98 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column99 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column100 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column101 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Column102 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents data_4_9 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column91 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column92 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column93 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column94 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column95 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Column96 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents data_4_8 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column85 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column86 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column87 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column88 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column89 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Column90 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents data_4_7 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column79 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column80 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column81 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column82 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column83 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Column84 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents data_4_6 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column73 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column74 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column75 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column76 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column77 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column78 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents data_4_5 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column67 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column68 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column69 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column70 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column71 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Column72 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents data_4_4 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column61 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column62 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column63 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column64 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column65 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Column66 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+End Class

@@ -1,0 +1,49 @@
+Partial Class frmMain
+    Inherits DevComponents.DotNetBar.RibbonForm
+
+    Friend WithEvents data_4_3 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column55 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column56 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column57 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column58 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column59 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Column60 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents data_4_2 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column49 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column50 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column51 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column52 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column53 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Column54 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents data_4_1 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column43 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column44 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column45 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column46 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column47 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Column48 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents data_3_5 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column37 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column38 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column39 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column40 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column41 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Column42 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents data_3_4 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column31 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column32 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column33 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column34 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column35 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Column36 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents data_3_3 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column25 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column26 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column27 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column28 As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn
+    Friend WithEvents Column29 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Column30 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents data_3_2 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents Column19 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+    Friend WithEvents Column20 As DevComponents.DotNetBar.Controls.DataGridViewLabelXColumn
+End Class
