@@ -110,7 +110,7 @@ Public Class CCenik
             .Value = 25
         End With
         With m_pCVoltas(3)
-            .nId = 107001
+            .nId = 107003
             .Name = "Vypracování revizní zprávy při revizi nad 2000,- Kč"
             .Value = 20
         End With

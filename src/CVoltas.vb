@@ -40,6 +40,15 @@ Public Class CVoltas
     End Property
 
     ''' <summary>
+    ''' The same as Item(nIndex), under the name that CCenik calls.
+    ''' </summary>
+    Public ReadOnly Property Volta(ByVal nIndex As Integer) As CVolta
+        Get
+            Return Item(nIndex)
+        End Get
+    End Property
+
+    ''' <summary>
     ''' A missing key gives Nothing.
     ''' </summary>
     Default Public ReadOnly Property Item(ByVal Key As String) As CVolta

@@ -36,6 +36,15 @@ Public Class CWorks
     End Property
 
     ''' <summary>
+    ''' The same as Item(nIndex), under the name that CCenik calls.
+    ''' </summary>
+    Public ReadOnly Property Work(ByVal nIndex As Integer) As CWork
+        Get
+            Return Item(nIndex)
+        End Get
+    End Property
+
+    ''' <summary>
     ''' A missing key gives Nothing.
     ''' </summary>
     Default Public ReadOnly Property Item(ByVal Key As String) As CWork

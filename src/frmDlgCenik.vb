@@ -30,7 +30,7 @@ Public Class frmDlgCenik
         If TypeOf oTarget Is DevComponents.DotNetBar.Controls.DataGridViewX Then
             'Casting to Generic datagridview type
             With DirectCast(oTarget, DevComponents.DotNetBar.Controls.DataGridViewX)
-                Dim oWork As CWork = frmMain.Revize.Cenik.Item(nIndex)
+                Dim oWork As CWork = frmMain.Revize.Cenik.Work(nIndex)
                 .Rows(nRow).Cells(0).Value = oWork.nID.ToString
                 .Rows(nRow).Cells(1).Value = oWork.Name
                 .Rows(nRow).Cells(2).Value = oWork.Cena
