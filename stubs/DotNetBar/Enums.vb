@@ -64,7 +64,10 @@ Namespace DevComponents.DotNetBar
         Image
     End Enum
     Public Enum eImagePosition
+        Left
+        Right
         Top
+        Bottom
     End Enum
     Public Enum eItemAlignment
         Center

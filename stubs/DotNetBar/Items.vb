@@ -32,6 +32,7 @@ Namespace DevComponents.DotNetBar
         Inherits Collections.ObjectModel.Collection(Of BaseItem)
 
         Friend Event Changed As EventHandler
+        Friend Owner As BaseItem
 
         Public Sub AddRange(ByVal items As BaseItem())
             For Each pItem As BaseItem In items
@@ -41,6 +42,7 @@ Namespace DevComponents.DotNetBar
 
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As BaseItem)
             MyBase.InsertItem(index, item)
+            item.Parent = Owner
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
 
@@ -65,9 +67,12 @@ Namespace DevComponents.DotNetBar
         Friend Event Changed As EventHandler
 
         Public Sub New()
+            m_pSubItems.Owner = Me
             AddHandler m_pSubItems.Changed, Sub() OnChanged()
         End Sub
 
+        ''' <summary>The item whose SubItems hold this one.</summary>
+        Public Property Parent As BaseItem
         Public Property Name As String = ""
         Public Property Tag As Object
         Public Property Tooltip As String = ""
@@ -225,13 +230,18 @@ Namespace DevComponents.DotNetBar
 
         Public Overrides Sub RaiseClick()
             If Not Enabled Then Return
+            ' Buttons of one OptionGroup act as option buttons: the clicked one is checked.
+            If OptionGroup <> "" AndAlso Parent IsNot Nothing Then
+                For Each pOther As ButtonItem In Parent.SubItems.OfType(Of ButtonItem)().Where(Function(b) b.OptionGroup = OptionGroup)
+                    pOther.Checked = pOther Is Me
+                Next
+            End If
             MyBase.RaiseClick()
             If Command IsNot Nothing Then Command.Execute(Me)
         End Sub
 
         Protected Overrides Function NewView() As Control
-            Dim pButton As New Button With {.AutoSize = True, .FlatStyle = FlatStyle.Flat,
-                                             .TextImageRelation = TextImageRelation.ImageAboveText, .Margin = New Padding(1)}
+            Dim pButton As New Button With {.AutoSize = True, .FlatStyle = FlatStyle.Flat, .Margin = New Padding(1)}
             pButton.FlatAppearance.BorderSize = 0
             AddHandler pButton.Click, Sub() pViewClick(pButton)
             Return pButton
@@ -241,6 +251,7 @@ Namespace DevComponents.DotNetBar
             MyBase.UpdateView(pView)
             Dim pButton As Button = DirectCast(pView, Button)
             pButton.Image = m_pImage
+            pButton.TextImageRelation = If(ImagePosition = eImagePosition.Top, TextImageRelation.ImageAboveText, TextImageRelation.ImageBeforeText)
             pButton.FlatAppearance.BorderSize = If(m_pChecked, 1, 0)
             pButton.BackColor = If(m_pChecked, SystemColors.GradientActiveCaption, Color.Transparent)
             If SubItems.Count > 0 AndAlso Not pButton.Text.EndsWith(" ▾") Then pButton.Text &= " ▾"

@@ -2,19 +2,21 @@ Imports System.Globalization
 Imports System.Threading
 
 ''' <summary>
-''' While it lives, answers each modal dialog (message box, file dialog, form) that opens on this
-''' thread with the given result, and keeps the dialogs' captions and texts.
+''' While it lives, answers each modal dialog (message box, form) that opens on this thread with the
+''' given result, types sFile into a file dialog and confirms it, and keeps the dialogs' captions.
 ''' </summary>
 Public NotInheritable Class DialogAnswer
     Implements IDisposable
 
     Private ReadOnly m_pTimer As New Windows.Forms.Timer With {.Interval = 40}
     Private ReadOnly m_pAnswer As DialogResult
+    Private ReadOnly m_sFile As String
     Private ReadOnly m_pSeen As New HashSet(Of Form)
     Public ReadOnly Captions As New List(Of String)
 
-    Public Sub New(ByVal pAnswer As DialogResult)
+    Public Sub New(ByVal pAnswer As DialogResult, Optional ByVal sFile As String = Nothing)
         m_pAnswer = pAnswer
+        m_sFile = sFile
         AddHandler m_pTimer.Tick, AddressOf pTick
         m_pTimer.Start()
     End Sub
@@ -23,7 +25,13 @@ Public NotInheritable Class DialogAnswer
         For Each pForm As Form In Application.OpenForms.Cast(Of Form).ToList()
             If pForm.Modal AndAlso pForm.Visible Then
                 If m_pSeen.Add(pForm) Then Captions.Add(pForm.Text)
-                pForm.DialogResult = m_pAnswer
+                Dim pName As ComboBox = pForm.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                If m_sFile IsNot Nothing AndAlso pForm.GetType().Name = "DialogForm" AndAlso pName IsNot Nothing Then
+                    pName.Text = m_sFile
+                    pForm.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+                Else
+                    pForm.DialogResult = m_pAnswer
+                End If
             End If
         Next
     End Sub
