@@ -224,18 +224,19 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(ByVal value As Boolean)
                 m_pChecked = value
+                ' Buttons of one OptionGroup act as option buttons: one checked at a time.
+                If value AndAlso OptionGroup <> "" AndAlso Parent IsNot Nothing Then
+                    For Each pOther As ButtonItem In Parent.SubItems.OfType(Of ButtonItem)().Where(Function(b) b IsNot Me AndAlso b.OptionGroup = OptionGroup)
+                        pOther.Checked = False
+                    Next
+                End If
                 OnChanged()
             End Set
         End Property
 
         Public Overrides Sub RaiseClick()
             If Not Enabled Then Return
-            ' Buttons of one OptionGroup act as option buttons: the clicked one is checked.
-            If OptionGroup <> "" AndAlso Parent IsNot Nothing Then
-                For Each pOther As ButtonItem In Parent.SubItems.OfType(Of ButtonItem)().Where(Function(b) b.OptionGroup = OptionGroup)
-                    pOther.Checked = pOther Is Me
-                Next
-            End If
+            If OptionGroup <> "" Then Checked = True
             MyBase.RaiseClick()
             If Command IsNot Nothing Then Command.Execute(Me)
         End Sub
