@@ -18,6 +18,7 @@ Partial Public Class frmDlgFakturace
             .Splatnost = CDate(String.Format(dtpFSplatnost.Text, "dd.MM.yyyy"))
             .Plneni = CDate(String.Format(dtpFPlneni.Text, "dd.MM.yyyy"))
             .Sleva = udFSleva.Value
+            .DPH = udFDPH.Value
             ' The payment method is stored as the combo's index, so reordering its items changes
             ' what saved values mean.
             .Uhrada = cbFUhrada.SelectedIndex

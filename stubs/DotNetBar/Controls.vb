@@ -152,6 +152,13 @@ Namespace DevComponents.DotNetBar.Controls
 
         Public Property Style As eDotNetBarStyle
         Public Property WatermarkText As String
+
+        Protected Overrides Sub OnDrawItem(ByVal e As DrawItemEventArgs)
+            e.DrawBackground()
+            If e.Index >= 0 Then TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.VerticalCenter)
+            e.DrawFocusRectangle()
+            MyBase.OnDrawItem(e)
+        End Sub
     End Class
 
     ''' <summary>The grid.</summary>
@@ -439,6 +446,7 @@ Namespace DevComponents.Editors.DateTimeAdv
     ''' <summary>Edits a date; its Text is dd.MM.yyyy.</summary>
     Public Class DateTimeInput
         Inherits DateTimePicker
+        Implements ISupportInitialize
 
         Public ReadOnly Property BackgroundStyle As New DotNetBar.ElementStyle
         Public ReadOnly Property ButtonDropDown As New InputButtonSettings
@@ -449,6 +457,12 @@ Namespace DevComponents.Editors.DateTimeAdv
         Public Sub New()
             Format = DateTimePickerFormat.Custom
             CustomFormat = "dd.MM.yyyy"
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
     End Class
 End Namespace

@@ -2,36 +2,45 @@ Imports System.Globalization
 Imports System.Threading
 
 ''' <summary>
-''' While it lives, answers each modal dialog (message box, form) that opens on this thread with the
-''' given result, types sFile into a file dialog and confirms it, and keeps the dialogs' captions.
+''' While it lives, answers each modal dialog that opens on this thread: a message box gets Answer,
+''' a file dialog gets File typed in and confirmed (Answer when File is Nothing), and a form of the
+''' program is handed to OnDialog, which runs from the message loop and closes it. Keeps captions.
 ''' </summary>
 Public NotInheritable Class DialogAnswer
     Implements IDisposable
 
     Private ReadOnly m_pTimer As New Windows.Forms.Timer With {.Interval = 40}
-    Private ReadOnly m_pAnswer As DialogResult
-    Private ReadOnly m_sFile As String
     Private ReadOnly m_pSeen As New HashSet(Of Form)
     Public ReadOnly Captions As New List(Of String)
+    ''' <summary>Texty zobrazených hlášení (MessageBoxForm v Mono drží text v poli msgbox_text).</summary>
+    Public ReadOnly Texts As New List(Of String)
+    Public Property Answer As DialogResult
+    Public Property File As String
+    Public Property OnDialog As Action(Of Form)
 
-    Public Sub New(ByVal pAnswer As DialogResult, Optional ByVal sFile As String = Nothing)
-        m_pAnswer = pAnswer
-        m_sFile = sFile
+    Public Sub New(ByVal pAnswer As DialogResult, Optional ByVal sFile As String = Nothing, Optional ByVal pOnDialog As Action(Of Form) = Nothing)
+        Answer = pAnswer : File = sFile : OnDialog = pOnDialog
         AddHandler m_pTimer.Tick, AddressOf pTick
         m_pTimer.Start()
     End Sub
 
     Private Sub pTick(sender As Object, e As EventArgs)
         For Each pForm As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If pForm.Modal AndAlso pForm.Visible Then
-                If m_pSeen.Add(pForm) Then Captions.Add(pForm.Text)
-                Dim pName As ComboBox = pForm.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                If m_sFile IsNot Nothing AndAlso pForm.GetType().Name = "DialogForm" AndAlso pName IsNot Nothing Then
-                    pName.Text = m_sFile
-                    pForm.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
-                Else
-                    pForm.DialogResult = m_pAnswer
-                End If
+            If Not (pForm.Modal AndAlso pForm.Visible) Then Continue For
+            Dim bNew As Boolean = m_pSeen.Add(pForm)
+            If bNew Then
+                Captions.Add(pForm.Text)
+                Dim pText As Reflection.FieldInfo = pForm.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                If pText IsNot Nothing Then Texts.Add(CStr(pText.GetValue(pForm)))
+            End If
+            Dim pName As ComboBox = pForm.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+            If pForm.GetType().Assembly Is GetType(CenikRevizi.frmMain).Assembly AndAlso OnDialog IsNot Nothing Then
+                If bNew Then pForm.BeginInvoke(OnDialog, pForm)
+            ElseIf File IsNot Nothing AndAlso pForm.GetType().Name = "DialogForm" AndAlso pName IsNot Nothing Then
+                pName.Text = File
+                pForm.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+            Else
+                pForm.DialogResult = Answer
             End If
         Next
     End Sub
