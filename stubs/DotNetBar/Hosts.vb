@@ -64,6 +64,22 @@ Namespace DevComponents.DotNetBar
     Public Class OfficeForm
         Inherits Form
 
+        ''' <summary>
+        ''' A closed dialog that nobody disposed is left to the garbage collector; Mono's Form then
+        ''' unlinks its owner on the finalizer thread, where GDI+ fails and ends the process.
+        ''' </summary>
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then MyBase.Dispose(disposing)
+        End Sub
+
+        ''' <summary>Unlinks the forms it owned (its file dialogs' forms) for the same reason.</summary>
+        Protected Overrides Sub OnFormClosed(ByVal e As FormClosedEventArgs)
+            For Each pOwned As Form In OwnedForms
+                pOwned.Owner = Nothing
+            Next
+            MyBase.OnFormClosed(e)
+        End Sub
+
         Public Property EnableGlass As Boolean
         Public Property CaptionVisible As Boolean = True
 
