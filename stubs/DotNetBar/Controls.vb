@@ -218,14 +218,14 @@ Namespace DevComponents.DotNetBar.Controls
     Public Class NumberInputCell
         Inherits DataGridViewTextBoxCell
 
-        Private Function pColumn() As INumberInputColumn
-            Return TryCast(OwningColumn, INumberInputColumn)
+        Private Function pColumn() As NumberInputColumn
+            Return TryCast(OwningColumn, NumberInputColumn)
         End Function
 
         Protected Overrides Function GetFormattedValue(ByVal value As Object, ByVal rowIndex As Integer, ByRef cellStyle As DataGridViewCellStyle,
                                                        ByVal valueTypeConverter As TypeConverter, ByVal formattedValueTypeConverter As TypeConverter,
                                                        ByVal context As DataGridViewDataErrorContexts) As Object
-            Dim pCol As INumberInputColumn = pColumn()
+            Dim pCol As NumberInputColumn = pColumn()
             If pCol IsNot Nothing AndAlso value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso IsNumeric(value) AndAlso Not String.IsNullOrEmpty(pCol.DisplayFormat) Then
                 Return CDbl(value).ToString(pCol.DisplayFormat)
             End If
@@ -234,87 +234,62 @@ Namespace DevComponents.DotNetBar.Controls
 
         Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle,
                                                       ByVal formattedValueTypeConverter As TypeConverter, ByVal valueTypeConverter As TypeConverter) As Object
-            Dim pCol As INumberInputColumn = pColumn()
+            Dim pCol As NumberInputColumn = pColumn()
             If pCol Is Nothing Then Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
             Dim sText As String = Regex.Replace(CStr(If(formattedValue, "")), "[^0-9,.\-]", "")
             Dim dValue As Double = 0
             Double.TryParse(sText, NumberStyles.Number, CultureInfo.CurrentCulture, dValue)
-            Return pCol.ToValue(Math.Max(pCol.Min, Math.Min(pCol.Max, dValue)))
+            Return pCol.ToValue(dValue)
         End Function
     End Class
 
-    Public Interface INumberInputColumn
-        ReadOnly Property DisplayFormat As String
-        ReadOnly Property Min As Double
-        ReadOnly Property Max As Double
-        Function ToValue(ByVal dValue As Double) As Object
-    End Interface
-
-    Public Class DataGridViewIntegerInputColumn
+    ''' <summary>A column of NumberInputCells.</summary>
+    Public MustInherit Class NumberInputColumn
         Inherits DataGridViewColumn
-        Implements INumberInputColumn
 
-        Public Sub New()
+        Protected Sub New(ByVal pValueType As Type)
             MyBase.New(New NumberInputCell)
-            ValueType = GetType(Integer)
+            ValueType = pValueType
         End Sub
 
         Public ReadOnly Property BackgroundStyle As New ElementStyle
-        Public Property DisplayFormat As String Implements INumberInputColumn.DisplayFormat
-        Public Property MinValue As Integer = Integer.MinValue
-        Public Property MaxValue As Integer = Integer.MaxValue
+        Public Property DisplayFormat As String
         Public Property ShowUpDown As Boolean
-        Public Property Increment As Integer = 1
         Public Property Enabled As Boolean = True
 
-        Private ReadOnly Property Min As Double Implements INumberInputColumn.Min
-            Get
-                Return MinValue
-            End Get
-        End Property
+        ''' <summary>The typed number as the column's value, within MinValue and MaxValue.</summary>
+        Friend MustOverride Function ToValue(ByVal dValue As Double) As Object
+    End Class
 
-        Private ReadOnly Property Max As Double Implements INumberInputColumn.Max
-            Get
-                Return MaxValue
-            End Get
-        End Property
+    Public Class DataGridViewIntegerInputColumn
+        Inherits NumberInputColumn
 
-        Private Function ToValue(ByVal dValue As Double) As Object Implements INumberInputColumn.ToValue
-            Return CInt(Math.Round(dValue))
+        Public Sub New()
+            MyBase.New(GetType(Integer))
+        End Sub
+
+        Public Property MinValue As Integer = Integer.MinValue
+        Public Property MaxValue As Integer = Integer.MaxValue
+        Public Property Increment As Integer = 1
+
+        Friend Overrides Function ToValue(ByVal dValue As Double) As Object
+            Return CInt(Math.Round(Math.Max(MinValue, Math.Min(MaxValue, dValue))))
         End Function
     End Class
 
     Public Class DataGridViewDoubleInputColumn
-        Inherits DataGridViewColumn
-        Implements INumberInputColumn
+        Inherits NumberInputColumn
 
         Public Sub New()
-            MyBase.New(New NumberInputCell)
-            ValueType = GetType(Double)
+            MyBase.New(GetType(Double))
         End Sub
 
-        Public ReadOnly Property BackgroundStyle As New ElementStyle
-        Public Property DisplayFormat As String Implements INumberInputColumn.DisplayFormat
         Public Property MinValue As Double = Double.MinValue
         Public Property MaxValue As Double = Double.MaxValue
-        Public Property ShowUpDown As Boolean
         Public Property Increment As Double = 1
-        Public Property Enabled As Boolean = True
 
-        Private ReadOnly Property Min As Double Implements INumberInputColumn.Min
-            Get
-                Return MinValue
-            End Get
-        End Property
-
-        Private ReadOnly Property Max As Double Implements INumberInputColumn.Max
-            Get
-                Return MaxValue
-            End Get
-        End Property
-
-        Private Function ToValue(ByVal dValue As Double) As Object Implements INumberInputColumn.ToValue
-            Return dValue
+        Friend Overrides Function ToValue(ByVal dValue As Double) As Object
+            Return Math.Max(MinValue, Math.Min(MaxValue, dValue))
         End Function
     End Class
 End Namespace

@@ -213,15 +213,35 @@ Namespace DevComponents.DotNetBar
         Public Property DisabledBackColor As Color
     End Class
 
-    ''' <summary>A group of ribbon buttons with its title below them.</summary>
-    Public Class RibbonBar
+    ''' <summary>A control that shows its Items side by side.</summary>
+    Public MustInherit Class ItemBar
         Inherits Control
         Implements IItemHost
 
-        Private ReadOnly m_pPanel As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = True}
-        Private ReadOnly m_pTitle As New Label With {.Dock = DockStyle.Bottom, .Height = 16, .TextAlign = ContentAlignment.MiddleCenter}
+        Private ReadOnly m_pPanel As New FlowLayoutPanel With {.Dock = DockStyle.Fill}
 
         Public ReadOnly Property Items As New SubItemsCollection
+        Public Property Style As eDotNetBarStyle
+
+        Protected Sub New(ByVal bWrap As Boolean)
+            m_pPanel.WrapContents = bWrap
+            Controls.Add(m_pPanel)
+            AddHandler Items.Changed, Sub() FillViews(m_pPanel, Items)
+        End Sub
+
+        Private ReadOnly Property HostedItems As IEnumerable(Of BaseItem) Implements IItemHost.HostedItems
+            Get
+                Return Items
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>A group of ribbon buttons with its title below them.</summary>
+    Public Class RibbonBar
+        Inherits ItemBar
+
+        Private ReadOnly m_pTitle As New Label With {.Dock = DockStyle.Bottom, .Height = 16, .TextAlign = ContentAlignment.MiddleCenter}
+
         Public ReadOnly Property BackgroundStyle As New ElementStyle
         Public ReadOnly Property BackgroundMouseOverStyle As New ElementStyle
         Public ReadOnly Property TitleStyle As New ElementStyle
@@ -231,21 +251,13 @@ Namespace DevComponents.DotNetBar
         Public Property ContainerControlProcessDialogKey As Boolean
         Public Property DialogLauncherVisible As Boolean
         Public Property DragDropSupport As Boolean
-        Public Property Style As eDotNetBarStyle
         Public Property LicenseKey As String
         Public Property HorizontalItemAlignment As eHorizontalItemsAlignment
 
         Public Sub New()
-            Controls.Add(m_pPanel)
+            MyBase.New(True)
             Controls.Add(m_pTitle)
-            AddHandler Items.Changed, Sub() FillViews(m_pPanel, Items)
         End Sub
-
-        Private ReadOnly Property HostedItems As IEnumerable(Of BaseItem) Implements IItemHost.HostedItems
-            Get
-                Return Items
-            End Get
-        End Property
 
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
             MyBase.OnTextChanged(e)
@@ -255,12 +267,9 @@ Namespace DevComponents.DotNetBar
 
     ''' <summary>A bar of items in a row (the status bar).</summary>
     Public Class Bar
-        Inherits Control
-        Implements IItemHost, ISupportInitialize
+        Inherits ItemBar
+        Implements ISupportInitialize
 
-        Private ReadOnly m_pPanel As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False}
-
-        Public ReadOnly Property Items As New SubItemsCollection
         Public Property AntiAlias As Boolean
         Public Property BarType As eBarType
         Public Property CanAutoHide As Boolean
@@ -279,20 +288,12 @@ Namespace DevComponents.DotNetBar
         Public Property ItemSpacing As Integer
         Public Property SaveLayoutChanges As Boolean
         Public Property Stretch As Boolean
-        Public Property Style As eDotNetBarStyle
         Public Property PaddingBottom As Integer
         Public Property PaddingTop As Integer
 
         Public Sub New()
-            Controls.Add(m_pPanel)
-            AddHandler Items.Changed, Sub() FillViews(m_pPanel, Items)
+            MyBase.New(False)
         End Sub
-
-        Private ReadOnly Property HostedItems As IEnumerable(Of BaseItem) Implements IItemHost.HostedItems
-            Get
-                Return Items
-            End Get
-        End Property
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

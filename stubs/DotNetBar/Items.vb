@@ -75,7 +75,8 @@ Namespace DevComponents.DotNetBar
         Public Property Parent As BaseItem
         Public Property Name As String = ""
         Public Property Tag As Object
-        Public Property Tooltip As String = ""
+        Private m_pTooltip As String = ""
+        Private Shared ReadOnly s_pToolTip As New ToolTip
         Public Property GlobalItem As Boolean = True
         Public Property CanCustomize As Boolean = True
         Public Property ItemAlignment As eItemAlignment
@@ -83,6 +84,16 @@ Namespace DevComponents.DotNetBar
         Public Property AutoCollapseOnClick As Boolean = True
         Public Property Style As eDotNetBarStyle
         Public Property BeginGroup As Boolean
+
+        Public Property Tooltip As String
+            Get
+                Return m_pTooltip
+            End Get
+            Set(ByVal value As String)
+                m_pTooltip = If(value, "")
+                OnChanged()
+            End Set
+        End Property
 
         Public ReadOnly Property SubItems As SubItemsCollection
             Get
@@ -157,6 +168,7 @@ Namespace DevComponents.DotNetBar
 
         Protected Overridable Sub UpdateView(ByVal pView As Control)
             pView.Text = MessageBoxEx.PlainText(m_pText)
+            s_pToolTip.SetToolTip(pView, m_pTooltip)
             pView.Visible = m_pVisible
             pView.Enabled = m_pEnabled
             If m_pWidth > 0 Then pView.Width = m_pWidth
