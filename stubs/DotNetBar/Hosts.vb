@@ -47,20 +47,7 @@ Namespace DevComponents.DotNetBar
         End Sub
     End Module
 
-    ''' <summary>The main form; ribbon buttons' shortcuts work from the keyboard.</summary>
-    Public Class RibbonForm
-        Inherits Form
-
-        Public Property EnableGlass As Boolean
-        Public Property CaptionVisible As Boolean = True
-
-        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
-            If RunShortcut(Me, keyData) Then Return True
-            Return MyBase.ProcessCmdKey(msg, keyData)
-        End Function
-    End Class
-
-    ''' <summary>A dialog form; TitleText is its window title.</summary>
+    ''' <summary>A dialog form; TitleText is its window title; its buttons' shortcuts work from the keyboard.</summary>
     Public Class OfficeForm
         Inherits Form
 
@@ -96,6 +83,11 @@ Namespace DevComponents.DotNetBar
             If RunShortcut(Me, keyData) Then Return True
             Return MyBase.ProcessCmdKey(msg, keyData)
         End Function
+    End Class
+
+    ''' <summary>The main form, an OfficeForm with a ribbon.</summary>
+    Public Class RibbonForm
+        Inherits OfficeForm
     End Class
 
     ''' <summary>Texts of the ribbon's own menus; kept only.</summary>
