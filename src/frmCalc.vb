@@ -41,7 +41,7 @@ Public Class frmCalc
     End Sub
 
     ''' <summary>Zpracuje jedno tlačítko: číslici, čárku, operaci, = nebo C.</summary>
-    Public Sub PressKey(ByVal sKey As String)
+    Private Sub PressKey(ByVal sKey As String)
         Select Case sKey
             Case "C"
                 m_pAccumulator = 0 : m_pOperation = "" : m_pIsNewEntry = True : txtDisplay.Text = "0"
