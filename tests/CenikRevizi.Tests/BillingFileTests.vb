@@ -13,10 +13,7 @@ Public Class BillingFileTests
     End Sub
 
     Private Function pWriteBilling(ByVal sName As String) As String
-        Dim pRevize As New CRevize
-        Using New DialogAnswer(DialogResult.OK)
-            pRevize.CreateDefaultBlank()
-        End Using
+        Dim pRevize As CRevize = NewBilling()
         pRevize.Odberatel.Name = "Obec Lhota"
         pRevize.Cenik.Work(2).Pocet = 3
         Dim sFile As String = Path.Combine(CSTRING_APP_USER_PATH, sName & ".rzf")
@@ -97,10 +94,7 @@ Public Class BillingFileTests
         Assert.Equal("Revizní zpráva - Dům 7", DirectCast(GetMember(pMain, "tabItemRevize"), SuperTabItem).Text)
         Assert.False(pMain.Revize.IsChanged)
 
-        Dim pRead As New CRevize
-        Using New DialogAnswer(DialogResult.OK)
-            pRead.CreateDefaultBlank()
-        End Using
+        Dim pRead As CRevize = NewBilling()
         Assert.True(pRead.LoadFromFile(sFile))
         Assert.Equal(4, pRead.Cenik.Work(3).Pocet)
         Assert.Equal(820.0, pMain.Revize.Faktura.Cena)   ' 656 Kč + 25 % (pásmo 500 až 2000 Kč)

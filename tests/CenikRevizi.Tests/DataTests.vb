@@ -3,14 +3,6 @@ Imports CenikRevizi
 Public Class DataTests
     Private ReadOnly m_strRoot As String = UseTempFolders()
 
-    Private Function pNewRevize() As CRevize
-        Dim pRevize As New CRevize
-        Using New DialogAnswer(DialogResult.OK)
-            pRevize.CreateDefaultBlank()
-        End Using
-        Return pRevize
-    End Function
-
     <Fact>
     Public Sub MissingDefaultListIsWrittenWithBuiltInPricesAndReadNextTime()
         Dim strDefault As String = Path.Combine(CSTRING_APP_DATA_PATH, "default.rzc")
@@ -35,7 +27,7 @@ Public Class DataTests
 
     <Fact>
     Public Sub BillingKeepsItsPartsThroughWriteAndLoad()
-        Dim pRevize As CRevize = pNewRevize()
+        Dim pRevize As CRevize = NewBilling()
         pRevize.Dodavatel.Name = "Jan Novák" : pRevize.Dodavatel.Banka = "Banka 123/0100"
         pRevize.Odberatel.Objekt = "Byt 12" : pRevize.Odberatel.IsPlatceDPH = True
         pRevize.Odberatel.ObdobiOd = New Date(2026, 3, 1) : pRevize.Odberatel.ObdobiDo = New Date(2026, 3, 31)
@@ -46,7 +38,7 @@ Public Class DataTests
         Dim strFile As String = Path.Combine(CSTRING_APP_USER_PATH, "Byt 12.rzf")
         Assert.True(pRevize.WriteToFile(strFile))
 
-        Dim pRead As CRevize = pNewRevize()
+        Dim pRead As CRevize = NewBilling()
         Assert.True(pRead.LoadFromFile(strFile))
         Assert.Equal("Byt 12", pRead.Name)
         Assert.Equal("Jan Novák", pRead.Dodavatel.Name)
@@ -65,7 +57,7 @@ Public Class DataTests
 
     <Fact>
     Public Sub OutOfOrderOrMissingFileDoesNotLoad()
-        Dim pRevize As CRevize = pNewRevize()
+        Dim pRevize As CRevize = NewBilling()
         Dim strFile As String = Path.Combine(CSTRING_APP_USER_PATH, "poradi.rzf")
         WriteToCipherFile(":START:" & vbCrLf & ":REVIZE:" & vbCrLf & "x" & vbCrLf & ":ODBERATEL:" & vbCrLf, strFile, "FILE_PASSWORD_PLACEHOLDER")
         Assert.False(pRevize.LoadFromFile(strFile))

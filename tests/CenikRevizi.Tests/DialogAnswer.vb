@@ -61,4 +61,13 @@ Public Module TestSetup
         Directory.CreateDirectory(CenikRevizi.SharedMain.CSTRING_APP_USER_PATH)
         Return strRoot
     End Function
+
+    ''' <summary>Prázdná revize s výchozím ceníkem (hlášení o chybějícím ceníku potvrdí).</summary>
+    Public Function NewBilling() As CenikRevizi.CRevize
+        Dim pRevize As New CenikRevizi.CRevize
+        Using New DialogAnswer(DialogResult.OK)
+            pRevize.CreateDefaultBlank()
+        End Using
+        Return pRevize
+    End Function
 End Module
