@@ -4,13 +4,7 @@ Imports DevComponents.DotNetBar
 ''' <summary>Nová, otevřená, uložená a smazaná revize z hlavního okna (úlohy 5, 6, 7).</summary>
 <Collection("UI")>
 Public Class BillingFileTests
-    Implements IDisposable
-
-    Private ReadOnly m_strRoot As String = UseTempFolders()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseMain()
-    End Sub
+    Inherits MainWindowTest
 
     Private Function pWriteBilling(ByVal sName As String) As String
         Dim pRevize As CRevize = NewBilling()

@@ -4,13 +4,7 @@ Imports DevComponents.DotNetBar
 ''' <summary>Doklady a záložky prohlížeče (úlohy 9, 16, 17, 18); WebBrowser nemá pod Mono jádro.</summary>
 <Collection("UI")>
 Public Class BrowserTabTests
-    Implements IDisposable
-
-    Private ReadOnly m_strRoot As String = UseTempFolders()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseMain()
-    End Sub
+    Inherits MainWindowTest
 
     Private Function pTabs(ByVal pMain As frmMain) As SuperTabControl
         Return GetMember(pMain, "tabClient")

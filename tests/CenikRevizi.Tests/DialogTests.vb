@@ -3,13 +3,7 @@ Imports CenikRevizi
 ''' <summary>Dialogy hlavního okna tak, jak je otevírají jeho tlačítka (úlohy 8, 11, 12, 13, 15, 19).</summary>
 <Collection("UI")>
 Public Class DialogTests
-    Implements IDisposable
-
-    Private ReadOnly m_strRoot As String = UseTempFolders()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseMain()
-    End Sub
+    Inherits MainWindowTest
 
     <Fact>
     Public Sub InvoiceDialogRefusesBadValuesThenSavesIntoBilling()

@@ -72,3 +72,15 @@ Friend Module MainWindow
         Pump()
     End Sub
 End Module
+
+''' <summary>Základ testů hlavního okna: vlastní dočasné složky, po testu okno zavře.</summary>
+<Collection("UI")>
+Public MustInherit Class MainWindowTest
+    Implements IDisposable
+
+    Protected ReadOnly m_strRoot As String = UseTempFolders()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseMain()
+    End Sub
+End Class

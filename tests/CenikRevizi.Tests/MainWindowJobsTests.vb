@@ -5,13 +5,7 @@ Imports Microsoft.Win32
 ''' <summary>Ceníky, vzhled, konec, klávesové zkratky, klávesy mřížek a vlastní položky (úlohy 2, 3, 10, 14, 20, 21).</summary>
 <Collection("UI")>
 Public Class MainWindowJobsTests
-    Implements IDisposable
-
-    Private ReadOnly m_strRoot As String = UseTempFolders()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseMain()
-    End Sub
+    Inherits MainWindowTest
 
     Private Function pLabel(ByVal pMain As frmMain, ByVal sName As String) As String
         Return DirectCast(GetMember(pMain, sName), LabelX).Text

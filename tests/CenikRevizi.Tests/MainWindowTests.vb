@@ -4,13 +4,7 @@ Imports DevComponents.DotNetBar.Controls
 
 <Collection("UI")>
 Public Class MainWindowTests
-    Implements IDisposable
-
-    Private ReadOnly m_strRoot As String = UseTempFolders()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseMain()
-    End Sub
+    Inherits MainWindowTest
 
     <Fact>
     Public Sub StartShowsRibbonGridsFromDefaultListAndAsksForLicence()
