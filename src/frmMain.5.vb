@@ -431,6 +431,11 @@ Partial Public Class frmMain
         End Select
     End Sub
 
+    ' Mono's TableLayoutPanel does not size its scroll area from its cells: it gets the height of its rows.
+    Private Sub tabLayout_Layout(sender As Object, e As LayoutEventArgs) Handles tabLayout.Layout
+        tabLayout.AutoScrollMinSize = New Size(0, tabLayout.PreferredSize.Height)
+    End Sub
+
     Private Sub udSleva_ValueChanged(sender As Object, e As EventArgs) Handles udSleva.ValueChanged
         If m_pEnableCalculateWorks Then
             m_pRevize.Faktura.Sleva = udSleva.Value

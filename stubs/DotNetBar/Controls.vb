@@ -169,6 +169,11 @@ Namespace DevComponents.DotNetBar.Controls
         Public Property SelectAllSignVisible As Boolean
         Public Property PaintEnhancedSelection As Boolean
         Public Property UseCustomBackgroundColor As Boolean
+
+        ''' <summary>A key that a KeyDown handler has handled is not processed by the grid as well (Mono's grid would).</summary>
+        Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+            Return e.Handled OrElse MyBase.ProcessDataGridViewKey(e)
+        End Function
     End Class
 
     ''' <summary>A read-only column drawn as plain text.</summary>

@@ -210,13 +210,12 @@ Namespace DevComponents.DotNetBar
         Inherits Control
         Implements IItemHost
 
-        Private ReadOnly m_pPanel As New FlowLayoutPanel With {.Dock = DockStyle.Fill}
+        Protected ReadOnly m_pPanel As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False}
 
         Public ReadOnly Property Items As New SubItemsCollection
         Public Property Style As eDotNetBarStyle
 
-        Protected Sub New(ByVal bWrap As Boolean)
-            m_pPanel.WrapContents = bWrap
+        Protected Sub New()
             Controls.Add(m_pPanel)
             AddHandler Items.Changed, Sub() FillViews(m_pPanel, Items)
         End Sub
@@ -247,8 +246,12 @@ Namespace DevComponents.DotNetBar
         Public Property HorizontalItemAlignment As eHorizontalItemsAlignment
 
         Public Sub New()
-            MyBase.New(True)
             Controls.Add(m_pTitle)
+        End Sub
+
+        ''' <summary>The bar is never narrower than its items in one row.</summary>
+        Protected Overrides Sub SetBoundsCore(ByVal x As Integer, ByVal y As Integer, ByVal width As Integer, ByVal height As Integer, ByVal specified As BoundsSpecified)
+            MyBase.SetBoundsCore(x, y, Math.Max(width, m_pPanel.PreferredSize.Width), height, specified)
         End Sub
 
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
@@ -282,10 +285,6 @@ Namespace DevComponents.DotNetBar
         Public Property Stretch As Boolean
         Public Property PaddingBottom As Integer
         Public Property PaddingTop As Integer
-
-        Public Sub New()
-            MyBase.New(False)
-        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

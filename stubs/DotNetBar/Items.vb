@@ -254,7 +254,7 @@ Namespace DevComponents.DotNetBar
         End Sub
 
         Protected Overrides Function NewView() As Control
-            Dim pButton As New Button With {.AutoSize = True, .FlatStyle = FlatStyle.Flat, .Margin = New Padding(1)}
+            Dim pButton As New Button With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .FlatStyle = FlatStyle.Flat, .Margin = New Padding(1)}
             pButton.FlatAppearance.BorderSize = 0
             AddHandler pButton.Click, Sub() pViewClick(pButton)
             Return pButton
@@ -263,6 +263,14 @@ Namespace DevComponents.DotNetBar
         Protected Overrides Sub UpdateView(ByVal pView As Control)
             MyBase.UpdateView(pView)
             Dim pButton As Button = DirectCast(pView, Button)
+            ' An item with no text shows its tooltip, so that it can be found and clicked.
+            If pButton.Text = "" Then pButton.Text = Tooltip
+            ' A ribbon button takes its FixedSize, as the form scales it not; its text wraps under the image.
+            If Not FixedSize.IsEmpty Then
+                pButton.AutoSize = False
+                pButton.MinimumSize = FixedSize
+                pButton.MaximumSize = FixedSize
+            End If
             pButton.Image = m_pImage
             pButton.TextImageRelation = If(ImagePosition = eImagePosition.Top, TextImageRelation.ImageAboveText, TextImageRelation.ImageBeforeText)
             pButton.FlatAppearance.BorderSize = If(m_pChecked, 1, 0)

@@ -103,8 +103,23 @@ Public Class MainWindowJobsTests
         Assert.Equal("0,00 Kč", pLabel(pMain, "lblCenaData"))
         Invoke(pMain.data_1, "OnKeyDown", New KeyEventArgs(Keys.End))
         Assert.True(pMain.data_7_2(3, 9).Selected)
+        ' Mřížka, která klávesu měla, ji už sama nezpracuje.
+        Assert.Equal(3, pMain.data_1.CurrentCell.ColumnIndex)
+        Assert.Empty(pMain.data_1.SelectedCells)
         Invoke(pMain.data_7_2, "OnKeyDown", New KeyEventArgs(Keys.Home))
         Assert.True(pMain.data_1(3, 0).Selected)
+    End Sub
+
+    <Fact>
+    Public Sub GridAreaScrollsToTheLastGridAndHomeScrollsBack()
+        Dim pMain As frmMain = MainWindow.Open()
+        Dim pLayout As TableLayoutPanel = GetMember(pMain, "tabLayout")
+        pLayout.ScrollControlIntoView(pMain.data_7_2)
+        Pump()
+        Assert.True(pLayout.ClientRectangle.Contains(pMain.data_7_2.Bounds))
+        Invoke(pMain.data_7_2, "OnKeyDown", New KeyEventArgs(Keys.Home))
+        Pump()
+        Assert.True(pLayout.ClientRectangle.Contains(DirectCast(GetMember(pMain, "lblData_1"), Control).Bounds))
     End Sub
 
     <Fact>

@@ -28,6 +28,29 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub EveryRibbonButtonLiesInsideTheRibbon()
+        Dim pMain As frmMain = MainWindow.Open()
+        Dim pRibbon As RibbonControl = GetMember(pMain, "ribbonMain")
+        For Each pTab As RibbonTabItem In pRibbon.Items.OfType(Of RibbonTabItem)().ToArray()
+            pTab.RaiseClick()
+            Pump()
+            For Each pBar As RibbonBar In pTab.Panel.Controls.OfType(Of RibbonBar)()
+                For Each pButton As ButtonItem In pBar.Items.OfType(Of ButtonItem)()
+                    ' Tlačítko leží celé v každém rodiči až po pás karet.
+                    Dim pView As Control = pBar.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)()).Single(Function(c) c.Tag Is pButton)
+                    Dim pArea As Rectangle = pView.RectangleToScreen(pView.ClientRectangle)
+                    Dim pParent As Control = pView.Parent
+                    Do
+                        Assert.True(pParent.RectangleToScreen(pParent.ClientRectangle).Contains(pArea), pButton.Name & " v " & pParent.Name)
+                        If pParent Is pRibbon Then Exit Do
+                        pParent = pParent.Parent
+                    Loop
+                Next
+            Next
+        Next
+    End Sub
+
+    <Fact>
     Public Sub QuantityGivesLineTotalBandFeeDiscountAndRoundedInvoice()
         Dim pMain As frmMain = MainWindow.Open()
         TypeIntoCell(pMain.data_1, 3, 0, "5")          ' 5 x 82 = 410
