@@ -265,7 +265,7 @@ Namespace DevComponents.DotNetBar
             Dim pButton As Button = DirectCast(pView, Button)
             ' An item with no text shows its tooltip, so that it can be found and clicked.
             If pButton.Text = "" Then pButton.Text = Tooltip
-            ' A ribbon button takes its FixedSize, as the form scales it not; its text wraps under the image.
+            ' A ribbon button keeps its FixedSize whatever the form's scaling; its text wraps under the image.
             If Not FixedSize.IsEmpty Then
                 pButton.AutoSize = False
                 pButton.MinimumSize = FixedSize
