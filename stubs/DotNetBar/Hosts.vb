@@ -249,9 +249,15 @@ Namespace DevComponents.DotNetBar
             Controls.Add(m_pTitle)
         End Sub
 
+        ''' <summary>Its items keep their size, so the form's scaling leaves the bar's width as it is.</summary>
+        Protected Overrides Sub ScaleControl(ByVal factor As SizeF, ByVal specified As BoundsSpecified)
+            MyBase.ScaleControl(New SizeF(1, factor.Height), specified)
+        End Sub
+
         ''' <summary>The bar is never narrower than its items in one row.</summary>
-        Protected Overrides Sub SetBoundsCore(ByVal x As Integer, ByVal y As Integer, ByVal width As Integer, ByVal height As Integer, ByVal specified As BoundsSpecified)
-            MyBase.SetBoundsCore(x, y, Math.Max(width, m_pPanel.PreferredSize.Width), height, specified)
+        Protected Overrides Sub OnLayout(ByVal levent As LayoutEventArgs)
+            Width = Math.Max(Width, m_pPanel.Controls.Cast(Of Control)().Sum(Function(c) c.Width + c.Margin.Horizontal))
+            MyBase.OnLayout(levent)
         End Sub
 
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
