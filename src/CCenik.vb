@@ -765,7 +765,7 @@ Public Class CCenik
         Dim nCounter As Integer = 0
 
         strLine = osr.ReadLine
-        If strLine.Equals(":WORKS:") Then
+        If ":WORKS:".Equals(strLine) Then
             With m_pCWorks
                 For nCounter = 1 To .Count
                     strLine = osr.ReadLine
@@ -778,7 +778,7 @@ Public Class CCenik
             ' With one work line too many in the file, that extra line is read here instead of the
             ' marker and the load returns False.
             strLine = osr.ReadLine
-            If strLine.Equals(":VOLTAS:") Then
+            If ":VOLTAS:".Equals(strLine) Then
                 With m_pCVoltas
                     For nCounter = 1 To .Count
                         strLine = osr.ReadLine
@@ -788,7 +788,7 @@ Public Class CCenik
 
                 strLine = osr.ReadLine
                 ' The same applies to an extra fee line: it lands here and the result is False.
-                LoadFromStream = strLine.Equals(":END:")
+                LoadFromStream = ":END:".Equals(strLine)
                 Exit Function
             End If
         End If

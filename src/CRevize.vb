@@ -172,10 +172,11 @@ Public Class CRevize
 
     ''' <summary>
     ''' Sections must come in exactly this order. A mismatch returns False, but sections read before
-    ''' it stay filled. At the end of the text ReadLine gives Nothing, so a truncated text throws.
+    ''' it stay filled. At the end of the text ReadLine gives Nothing, so a truncated text returns
+    ''' False too.
     ''' </summary>
     Private Function pLoadFromStream(ByRef osr As System.IO.StringReader) As Boolean
-        If Not (osr.ReadLine.Equals(":START:") AndAlso osr.ReadLine.Equals(":REVIZE:")) Then
+        If Not (":START:".Equals(osr.ReadLine) AndAlso ":REVIZE:".Equals(osr.ReadLine)) Then
             Return False
         Else
             ' Read verbatim; the next WriteToFile replaces it with the file name.
@@ -183,7 +184,7 @@ Public Class CRevize
         End If
 
         'nacteni dodavatele
-        If Not osr.ReadLine.Equals(":DODODAVATEL:") Then
+        If Not ":DODODAVATEL:".Equals(osr.ReadLine) Then
             Return False
         End If
 
@@ -192,7 +193,7 @@ Public Class CRevize
         End If
 
         'nacteni odberatele
-        If Not osr.ReadLine.Equals(":ODBERATEL:") Then
+        If Not ":ODBERATEL:".Equals(osr.ReadLine) Then
             Return False
         End If
 
@@ -202,7 +203,7 @@ Public Class CRevize
 
 
         'nacteni faktury
-        If Not osr.ReadLine.Equals(":FAKTURA:") Then
+        If Not ":FAKTURA:".Equals(osr.ReadLine) Then
             Return False
         End If
 
@@ -278,8 +279,8 @@ Public Class CRevize
         m_pOdberatel.Email & ";" & _
         m_pOdberatel.IsPlatceDPH.ToString & ";" & _
         m_pOdberatel.Objekt & ";" & _
-        String.Format(CStr(m_pOdberatel.ObdobiOd), "dd.MM.yyyy") & ";" & _
-        String.Format(CStr(m_pOdberatel.ObdobiDo), "dd.MM.yyyy")
+        Format(m_pOdberatel.ObdobiOd, "dd.MM.yyyy") & ";" & _
+        Format(m_pOdberatel.ObdobiDo, "dd.MM.yyyy")
         osw.WriteLine(strLine)
 
         osw.WriteLine(":FAKTURA:")
@@ -287,9 +288,9 @@ Public Class CRevize
             m_pFaktura.Smlouva & ";" & _
             m_pFaktura.Objednavka & ";" & _
             CInt(m_pFaktura.Uhrada).ToString & ";" & _
-            String.Format(CStr(m_pFaktura.Vystaveni), "dd.MM.yyyy") & ";" & _
-            String.Format(CStr(m_pFaktura.Splatnost), "dd.MM.yyyy") & ";" & _
-            String.Format(CStr(m_pFaktura.Plneni), "dd.MM.yyyy") & ";" & _
+            Format(m_pFaktura.Vystaveni, "dd.MM.yyyy") & ";" & _
+            Format(m_pFaktura.Splatnost, "dd.MM.yyyy") & ";" & _
+            Format(m_pFaktura.Plneni, "dd.MM.yyyy") & ";" & _
             m_pFaktura.Sleva.ToString & ";" & _
             m_pFaktura.DPH.ToString & ";" & _
             m_pFaktura.Text & ";" & _

@@ -142,7 +142,7 @@ Module SharedMain
     Public Const CSTRING_HTML_TABLE_WORKS As String = "<table align=""center"" border='1' cellpadding='0' cellspacing='0' style='width:647.25pt; table-layout:fixed; border-collapse:collapse;'><col style ='width:55.26pt;'><col style ='width:315.73pt;'><col span='2' style ='width:55.26pt;'><col style ='width:86.81pt;'><col style ='width:86.81pt;'><tr style='height:13.84pt;'><td class='trCenter'>Položka</td><td class='trLeft'>Popis úkonu</td><td class='trCenter'>Jednotka</td><td class='trCenter'>Množství</td><td class='trCenter'>Cena / jednotka</td><td class='trCenter'>Cena bez DPH</td></tr>"
     Public Const CSTRING_HTML_TABLE_FOOTER As String = "<table align=""center"" cellpadding='0' cellspacing='0' style='width:655.13pt; table-layout:fixed;'><col style ='width:55.26pt;'><col style ='width:315.73pt;'><col span='2' style ='width:55.26pt;'><col span='2' style ='width:86.81pt;'>"
 
-    Public Const CSTRING_HTML_TABLE_DOKLAD As String = "<div><table align=""center"" cellpadding='0' cellspacing='0' style='width:711.17pt; table-layout:fixed;><col style ='width:178.39pt;'><col span='2' style ='width:177.59pt;'><col style ='width:157.87pt;'><col style ='width:19.73pt;'><tr style='height:13.84pt;'></tr>"
+    Public Const CSTRING_HTML_TABLE_DOKLAD As String = "<div><table align=""center"" cellpadding='0' cellspacing='0' style='width:711.17pt; table-layout:fixed;'><col style ='width:178.39pt;'><col span='2' style ='width:177.59pt;'><col style ='width:157.87pt;'><col style ='width:19.73pt;'><tr style='height:13.84pt;'></tr>"
     Public Const CSTRING_HTML_DOKLAD_FOOTER As String = "<tr style='height:58.26pt;'></tr><tr style='height:58.26pt;'></tr><tr style='height:13.84pt;'><td class='tdLeft'></td><td Class='tdCenter' colspan = '2' rowspan ='1'>.....................................................................</td></tr><tr style='height:13.84pt;'></tr><tr style='height:13.84pt;'><td class='tdLeft'></td> <td class='tdCenter' colspan = '2' rowspan ='1'>Razítko a podpis</td></tr><tr style='height:13.84pt;'></tr></table></div></body></html>"
 
 #End Region
@@ -199,7 +199,7 @@ Module SharedMain
 
     End Function
     Public Function SplitStringsFromLine(ByRef strLine As String) As String()
-        Dim _strarray() As String = strLine.Split(CSTRING_SPLITTER)
+        Dim _strarray() As String = Split(strLine, CSTRING_SPLITTER)
 
         Return _strarray
     End Function

@@ -32,16 +32,15 @@ Public Class frmArchive
             Dim tmpFileInfo As IO.FileInfo
             Dim tmpIndex As Integer = 0
 
-            ' A name counts as already present by a different rule in each mode: in new mode the
-            ' full source path in Cells(4) must match, otherwise the bare file name in Cells(0)
-            ' must match the entry name.
+            ' A name counts as already present when the bare file name in Cells(0) matches, in
+            ' both modes, because the archive keeps bare file names as its entry names.
             For i As Integer = 0 To Me.dlgOpen.FileNames.Count - 1
 
                 For Each tmpDataRow As DataGridViewRow In Me.dataView.Rows
 
                     If (Me.m_pNewMode) Then
 
-                        If (Me.dlgOpen.FileNames(i).Equals(tmpDataRow.Cells(4).Value)) Then
+                        If (IO.Path.GetFileName(Me.dlgOpen.FileNames(i)).Equals(tmpDataRow.Cells(0).Value)) Then
 
                             tmpFileExistInArchive = True
                             GoTo pkrDownToFileExistsInArchiveOrNot
@@ -120,14 +119,16 @@ pkrDownToFileExistsInArchiveOrNot:
 
         Dim tmpDeleteInFile As Boolean = False
 
-        ' tmpDeleteInFile is True only when an opened archive is confirmed; otherwise the rows are
-        ' removed from the grid alone.
+        ' tmpDeleteInFile is True only when an opened archive is confirmed; a No leaves grid and
+        ' archive as they are. In new mode the rows are removed from the grid alone.
         If (Not Me.m_pNewMode) Then
 
             Dim tmpResult As Windows.Forms.DialogResult = MsgBoxDeleteItem("<div><b>Opravdu chcete soubor(y) z Archivu odstranit ?</b></div>")
 
             If (tmpResult = DialogResult.Yes) Then
                 tmpDeleteInFile = True
+            Else
+                Exit Sub
             End If
         End If
 
@@ -252,8 +253,8 @@ pkrDownToNextDataGridViewRowCollectionLoop:
 
     Public Sub OpenArchive(ByVal strFilename As String, ByVal bForDelete As Boolean)
 
-        ' Entries are extracted to this temp folder only to read their size and creation time from
-        ' disk. ExtractToDirectory fails if a file with the same name is already there.
+        ' Entries are extracted to this temp folder only to read their size and time from disk.
+        ' ExtractToDirectory fails if a file with the same name is already there.
         Dim tmpDirInfo As New IO.DirectoryInfo(IO.Path.GetTempPath & "_RZATemp")
         Call tmpDirInfo.Create()
 
@@ -261,39 +262,43 @@ pkrDownToNextDataGridViewRowCollectionLoop:
         Me.m_pFileArchive = strFilename
 
         Me.m_pArchive = IO.Compression.ZipFile.OpenRead(Me.m_pFileArchive)
-        Call IO.Compression.ZipFileExtensions.ExtractToDirectory(Me.m_pArchive, IO.Path.GetTempPath & "_RZATemp")
+        Try
+            Call IO.Compression.ZipFileExtensions.ExtractToDirectory(Me.m_pArchive, IO.Path.GetTempPath & "_RZATemp")
 
-        ' Rows are written by position from zero, which assumes an empty grid; pOpenArchiveFile
-        ' clears it first.
-        Dim tmpIndex As Integer = 0
+            ' Rows are written by position from zero, which assumes an empty grid; pOpenArchiveFile
+            ' clears it first.
+            Dim tmpIndex As Integer = 0
 
-        For Each tmpFileInfo As IO.FileInfo In tmpDirInfo.GetFiles("*.*")
+            For Each tmpFileInfo As IO.FileInfo In tmpDirInfo.GetFiles("*.*")
 
-            With Me.dataView
+                With Me.dataView
 
-                .Rows.Add()
-                .Rows.Item(tmpIndex).Cells(0).Value = tmpFileInfo.Name
+                    .Rows.Add()
+                    .Rows.Item(tmpIndex).Cells(0).Value = tmpFileInfo.Name
 
-                If (tmpFileInfo.Extension.Equals(".rzf")) Then
-                    .Rows.Item(tmpIndex).Cells(1).Value = "Revize"
-                Else
-                    .Rows.Item(tmpIndex).Cells(1).Value = "Ceník"
-                End If
+                    If (tmpFileInfo.Extension.Equals(".rzf")) Then
+                        .Rows.Item(tmpIndex).Cells(1).Value = "Revize"
+                    Else
+                        .Rows.Item(tmpIndex).Cells(1).Value = "Ceník"
+                    End If
 
-                .Rows.Item(tmpIndex).Cells(2).Value = tmpFileInfo.Length / 1000.0
-                .Rows.Item(tmpIndex).Cells(3).Value = tmpFileInfo.CreationTime
-                ' An empty Cells(4) marks a row that came from an existing archive, not from a
-                ' source file.
-                .Rows.Item(tmpIndex).Cells(4).Value = ""
-            End With
+                    .Rows.Item(tmpIndex).Cells(2).Value = tmpFileInfo.Length / 1000.0
+                    ' Extraction gives the file the entry's time as its last write time.
+                    .Rows.Item(tmpIndex).Cells(3).Value = tmpFileInfo.LastWriteTime
+                    ' An empty Cells(4) marks a row that came from an existing archive, not from a
+                    ' source file.
+                    .Rows.Item(tmpIndex).Cells(4).Value = ""
+                End With
 
-            tmpFileInfo.Delete()
-            tmpIndex += 1
-        Next
+                tmpFileInfo.Delete()
+                tmpIndex += 1
+            Next
 
-        Me.m_pArchive.Dispose()
-        ' Non-recursive delete; succeeds only if the loop above left the folder empty.
-        Call tmpDirInfo.Delete()
+        Finally
+            Me.m_pArchive.Dispose()
+            ' Recursive, so a failed extraction leaves no files behind to stop the next open.
+            Call tmpDirInfo.Delete(True)
+        End Try
 
         Me.TitleText = "Aktivní Archiv - [ " & IO.Path.GetFileNameWithoutExtension(Me.m_pFileArchive) & " ]"
         Me.btnNewArchive.Enabled = True
@@ -363,13 +368,13 @@ pkrDownToNextDataGridViewRowCollectionLoop:
             End If
         End If
 
-        Me.dataView.Rows.Clear()
-        Me.btnSaveArchive.Enabled = False
-
         Dim tmpResult2 As Windows.Forms.DialogResult = ShowOpenArchiveDialog(Me.dlgOpen, Me)
 
+        ' A cancelled dialog leaves the grid and the archive in use as they were.
         If (tmpResult2 = Windows.Forms.DialogResult.OK) Then
 
+            Me.dataView.Rows.Clear()
+            Me.btnSaveArchive.Enabled = False
             Call OpenArchive(Me.dlgOpen.FileName, False)
         End If
     End Sub
@@ -394,24 +399,30 @@ pkrDownToNextDataGridViewRowCollectionLoop:
                 Me.m_pArchive = IO.Compression.ZipFile.Open(Me.m_pFileArchive, IO.Compression.ZipArchiveMode.Create)
 
                 Dim tmpIndex As Integer = 0
+                Try
 
-                For Each tmpDataGridViewRow As DataGridViewRow In Me.dataView.Rows
+                    For Each tmpDataGridViewRow As DataGridViewRow In Me.dataView.Rows
 
-                    ' Cells(4) holds the source path and Cells(0) the entry name, so the entry
-                    ' name is the bare file name.
-                    Call IO.Compression.ZipFileExtensions.CreateEntryFromFile(Me.m_pArchive, CStr(tmpDataGridViewRow.Cells(4).Value), CStr(tmpDataGridViewRow.Cells(0).Value), IO.Compression.CompressionLevel.Fastest)
+                        ' Cells(4) holds the source path and Cells(0) the entry name, so the entry
+                        ' name is the bare file name.
+                        Call IO.Compression.ZipFileExtensions.CreateEntryFromFile(Me.m_pArchive, CStr(tmpDataGridViewRow.Cells(4).Value), CStr(tmpDataGridViewRow.Cells(0).Value), IO.Compression.CompressionLevel.Fastest)
 
-                    If (Me.checkDeleteAfter.Checked) Then
-                        IO.File.Delete(CStr(tmpDataGridViewRow.Cells(4).Value))
-                    End If
+                        If (Me.checkDeleteAfter.Checked) Then
+                            IO.File.Delete(CStr(tmpDataGridViewRow.Cells(4).Value))
+                        End If
 
-                    ' After saving, Cells(4) holds the row index instead of a path, so no row
-                    ' refers to a source file any more.
-                    tmpDataGridViewRow.Cells(4).Value = tmpIndex.ToString
-                    tmpIndex += 1
-                Next
-
-                Me.m_pArchive.Dispose()
+                        ' After saving, Cells(4) holds the row index instead of a path, so no row
+                        ' refers to a source file any more.
+                        tmpDataGridViewRow.Cells(4).Value = tmpIndex.ToString
+                        tmpIndex += 1
+                    Next
+                Catch ex As IO.IOException
+                    ' A source file that is gone stops the save; the archive is still closed.
+                    MsgBox(ex.Message, MsgBoxStyle.OkOnly, CERROR_TITLE)
+                    Exit Sub
+                Finally
+                    Me.m_pArchive.Dispose()
+                End Try
 
                 Call MsgBoxArchiveInfo("Archiv by úspěšně vytvořen.")
 
@@ -441,39 +452,46 @@ pkrDownToNextDataGridViewRowCollectionLoop:
         If (Me.dlgFolder.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             Me.m_pArchive = IO.Compression.ZipFile.Open(Me.m_pFileArchive, IO.Compression.ZipArchiveMode.Read)
+            Try
 
-            Dim tmpFunctionButton As DevComponents.DotNetBar.ButtonX = TryCast(sender, DevComponents.DotNetBar.ButtonX)
+                Dim tmpFunctionButton As DevComponents.DotNetBar.ButtonX = TryCast(sender, DevComponents.DotNetBar.ButtonX)
 
-            If (TypeOf (tmpFunctionButton) Is ButtonX) Then
+                If (TypeOf (tmpFunctionButton) Is ButtonX) Then
 
-                ' One handler serves both buttons and tells them apart by caption, so the two
-                ' captions must stay different.
-                If (tmpFunctionButton.Text.Equals(Me.btnExtractAll.Text)) Then
+                    ' One handler serves both buttons and tells them apart by caption, so the two
+                    ' captions must stay different.
+                    If (tmpFunctionButton.Text.Equals(Me.btnExtractAll.Text)) Then
 
-                    ' ExtractToDirectory does not overwrite and fails if a file of the same name
-                    ' already exists in the folder.
-                    Call IO.Compression.ZipFileExtensions.ExtractToDirectory(Me.m_pArchive, Me.dlgFolder.SelectedPath)
-                Else
+                        ' ExtractToDirectory does not overwrite and fails if a file of the same name
+                        ' already exists in the folder.
+                        Call IO.Compression.ZipFileExtensions.ExtractToDirectory(Me.m_pArchive, Me.dlgFolder.SelectedPath)
+                    Else
 
-                    For Each tmpSelectedDataGridViewRow As DataGridViewRow In Me.dataView.Rows
+                        For Each tmpSelectedDataGridViewRow As DataGridViewRow In Me.dataView.Rows
 
-                        If (tmpSelectedDataGridViewRow.Selected) Then
+                            If (tmpSelectedDataGridViewRow.Selected) Then
 
-                            ' Extrahujeme jen vům vybraný soubor
-                            Dim tmpEntry As IO.Compression.ZipArchiveEntry = Me.m_pArchive.GetEntry(CStr(tmpSelectedDataGridViewRow.Cells(0).Value))
-                            ' GetEntry returns Nothing for names not in the archive; those rows
-                            ' are skipped.
-                            If (tmpEntry IsNot Nothing) Then
-                                ' ExtractToFile without the overwrite flag fails if the target
-                                ' file already exists.
-                                Call IO.Compression.ZipFileExtensions.ExtractToFile(tmpEntry, Me.dlgFolder.SelectedPath & "\" & tmpSelectedDataGridViewRow.Cells(0).Value)
+                                ' Extrahujeme jen vům vybraný soubor
+                                Dim tmpEntry As IO.Compression.ZipArchiveEntry = Me.m_pArchive.GetEntry(CStr(tmpSelectedDataGridViewRow.Cells(0).Value))
+                                ' GetEntry returns Nothing for names not in the archive; those rows
+                                ' are skipped.
+                                If (tmpEntry IsNot Nothing) Then
+                                    ' ExtractToFile without the overwrite flag fails if the target
+                                    ' file already exists.
+                                    Call IO.Compression.ZipFileExtensions.ExtractToFile(tmpEntry, Me.dlgFolder.SelectedPath & "\" & tmpSelectedDataGridViewRow.Cells(0).Value)
+                                End If
                             End If
-                        End If
-                    Next
+                        Next
+                    End If
                 End If
-            End If
-
-            Me.m_pArchive.Dispose()
+            Catch ex As IO.IOException
+                ' A file of the same name in the folder stops the extraction; the archive is
+                ' still closed.
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, CERROR_TITLE)
+                Exit Sub
+            Finally
+                Me.m_pArchive.Dispose()
+            End Try
             Call MsgBoxArchiveInfo("<div><b>Vybrané soubory byly úspěšně extrahovány.</b></div><div>do zvoleného adresáře """ & Me.dlgFolder.SelectedPath & """</div>")
         End If
     End Sub

@@ -119,7 +119,7 @@ Public Class frmDlgCenik
             With e.Cell
                 ' Only selections made while the grid has focus are redirected, so selecting a
                 ' read-only column moves the user to the editable price cell in the same row.
-                If dataView.Focused AndAlso (.ColumnIndex <> 2 And .State = DataGridViewElementStates.Selected) Then
+                If dataView.Focused AndAlso (.ColumnIndex <> 2 And (.State And DataGridViewElementStates.Selected) = DataGridViewElementStates.Selected) Then
                     dataView.CurrentCell = dataView(2, .RowIndex)
                     dataView.Columns(2).Selected = True
                 End If
@@ -152,6 +152,8 @@ Public Class frmDlgCenik
                     ' Ceiling rounds up even when prices are lowered. For example, -10 % of 15
                     ' gives 13.5, which is saved as 14.
                     .Item(nIndex).Cena = Math.Ceiling(.Item(nIndex).Cena * dMOD)
+                    ' The price grid shows the new price, so a later record save keeps it.
+                    If nIndex <= Me.dataCenik.RowCount Then Me.dataCenik(2, nIndex - 1).Value = .Item(nIndex).Cena
                 Next
                 .IsChanged = True
             End With

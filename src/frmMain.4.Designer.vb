@@ -307,7 +307,7 @@ Partial Class frmMain
         Me.Column88.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
         Me.Column88.BackgroundStyle.Class = "DataGridViewNumericBorder"
         Me.Column88.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
-        DataGridViewCellStyle178.Alignment = System.Windows.Forms.DataGridViewContentAlignment.TopRight
+        DataGridViewCellStyle178.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle178.Format = "N0"
         DataGridViewCellStyle178.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
         Me.Column88.DefaultCellStyle = DataGridViewCellStyle178

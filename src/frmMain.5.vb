@@ -411,8 +411,9 @@ Partial Public Class frmMain
                     e.Handled = True
                 End If
 
-            ' In the data_7 grids Delete clears the whole row (name, quantity, unit price); in the
-            ' other grids it zeroes only the quantity. Either way the totals are recalculated.
+            ' In the data_7 grids Delete clears the whole row (name, quantity, unit price) and prices
+            ' it into its fixed slot; in the other grids it zeroes only the quantity. Either way the
+            ' totals are recalculated.
             Case Keys.Delete
                 If nTabIndex = data_7_1.TabIndex Or nTabIndex = data_7_2.TabIndex Then
                     Select Case nColumn
@@ -420,6 +421,8 @@ Partial Public Class frmMain
                             oSender.Item(1, nRow).Value = ""
                             oSender.Item(3, nRow).Value = 0
                             oSender.Item(4, nRow).Value = 0
+                            pCalculateWorkEx(oSender)
+                            Exit Sub
                         Case Else
                             e.Handled = True
                             Exit Sub
@@ -522,7 +525,7 @@ Partial Public Class frmMain
             ' selections in other grids are cleared, so only one cell on the page is ever
             ' highlighted.
             If oSenderGrid.Focused Then
-                If Not oCell.ColumnIndex = 3 And oCell.State = DataGridViewElementStates.Selected Then
+                If Not oCell.ColumnIndex = 3 And (oCell.State And DataGridViewElementStates.Selected) = DataGridViewElementStates.Selected Then
                     oSenderGrid.Item(3, oCell.RowIndex).Selected = True
                     oSenderGrid.CurrentCell = oSenderGrid.Item(3, oCell.RowIndex)
                 End If

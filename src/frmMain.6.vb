@@ -20,13 +20,13 @@ Partial Public Class frmMain
 
         If pGrid.Focused Then
             If (pCell.ColumnIndex = 0) Or (pCell.ColumnIndex = 2) Then
-                If pCell.State = DataGridViewElementStates.Selected Then
+                If (pCell.State And DataGridViewElementStates.Selected) = DataGridViewElementStates.Selected Then
                     pGrid.Item(pCell.ColumnIndex + 1, pCell.RowIndex).Selected = True
                     pGrid.CurrentCell = pGrid.Item(pCell.ColumnIndex + 1, pCell.RowIndex)
                 End If
             End If
             If pCell.ColumnIndex = 5 Then
-                If pCell.State = DataGridViewElementStates.Selected Then
+                If (pCell.State And DataGridViewElementStates.Selected) = DataGridViewElementStates.Selected Then
                     pGrid.Item(3, pCell.RowIndex).Selected = True
                     pGrid.CurrentCell = pGrid.Item(3, pCell.RowIndex)
                 End If
@@ -277,7 +277,8 @@ Partial Public Class frmMain
 
                 If pDlgRes = Windows.Forms.DialogResult.Yes Then
                     m_pRevize.Cenik.WriteToFile(CSTRING_APP_DATA_PATH & "\default.rzc")
-                    m_pRevize.IsChanged = False
+                    ' Only the list's own flag: the invoice flag keeps the report's unsaved edits.
+                    m_pRevize.Cenik.IsChanged = False
                 Else
                     ' "neuložený" is the name pSaveCenikFile requires before it offers a save
                     ' dialog. pDeleteCenikFile treats it as a plain return to the default list.
@@ -320,7 +321,8 @@ Partial Public Class frmMain
         If m_pRevize.Cenik.Name.Equals("neuložený") Then
             Call pReLoadDefaultCenik(sender, e)
         Else
-            If Not String.IsNullOrEmpty(m_pCenikFileName) Then
+            ' A list stored with a report is not the file last opened, so nothing is deleted.
+            If Not String.IsNullOrEmpty(m_pCenikFileName) And Not m_pRevize.Cenik.Name.Equals("uložený s revizí") Then
                 Select Case MsgBoxDeleteValue("<div>Opravdu chcete soubor smazat ?</div>")
                     ' Any answer other than No goes ahead with the delete.
                     Case Is <> Windows.Forms.DialogResult.No

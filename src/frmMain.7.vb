@@ -390,7 +390,7 @@ Partial Public Class frmMain
         ' The invoice table has five columns: 178.39 + 2 × 177.59 + 157.87 + 19.73 = 711.17pt,
         ' which is the table width. Every colspan = '5' row below spans all of them.
         cursor.WriteLine("<div>" & _
-                         "<table align=" & Chr(34) & "center" & Chr(34) & " cellpadding='0' cellspacing='0' style='width:711.17pt; table-layout:fixed;>" & _
+                         "<table align=" & Chr(34) & "center" & Chr(34) & " cellpadding='0' cellspacing='0' style='width:711.17pt; table-layout:fixed;'>" & _
                          "<col style ='width:178.39pt;'>" & _
                          "<col span='2' style ='width:177.59pt;'>" & _
                          "<col style ='width:157.87pt;'>" & _
