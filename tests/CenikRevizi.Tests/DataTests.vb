@@ -62,6 +62,14 @@ Public Class DataTests
         WriteToCipherFile(":START:" & vbCrLf & ":REVIZE:" & vbCrLf & "x" & vbCrLf & ":ODBERATEL:" & vbCrLf, strFile, "FILE_PASSWORD_PLACEHOLDER")
         Assert.False(pRevize.LoadFromFile(strFile))
 
+        ' Utržený text: v hlavičce i uprostřed prací.
+        WriteToCipherFile(":START:" & vbCrLf, strFile, "FILE_PASSWORD_PLACEHOLDER")
+        Assert.False(pRevize.LoadFromFile(strFile))
+        pRevize.WriteToFile(strFile)
+        Dim strText As String = ReadFromCipherFile(strFile, "FILE_PASSWORD_PLACEHOLDER")
+        WriteToCipherFile(strText.Substring(0, strText.IndexOf(":WORKS:") + 200), strFile, "FILE_PASSWORD_PLACEHOLDER")
+        Assert.False(pRevize.LoadFromFile(strFile))
+
         Using pAnswer As New DialogAnswer(DialogResult.OK)
             Assert.False(pRevize.LoadFromFile(Path.Combine(CSTRING_APP_USER_PATH, "neni.rzf")))
             Assert.Single(pAnswer.Captions)

@@ -17,6 +17,8 @@ Public NotInheritable Class DialogAnswer
     Public Property Answer As DialogResult
     Public Property File As String
     Public Property OnDialog As Action(Of Form)
+    ''' <summary>Chyba z OnDialog: formulář se zavře a Dispose ji ohlásí, takže test skončí a neuvázne.</summary>
+    Private m_pFailure As Exception
 
     Public Sub New(ByVal pAnswer As DialogResult, Optional ByVal sFile As String = Nothing, Optional ByVal pOnDialog As Action(Of Form) = Nothing)
         Answer = pAnswer : File = sFile : OnDialog = pOnDialog
@@ -35,7 +37,13 @@ Public NotInheritable Class DialogAnswer
             End If
             Dim pName As ComboBox = pForm.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
             If pForm.GetType().Assembly Is GetType(CenikRevizi.frmMain).Assembly AndAlso OnDialog IsNot Nothing Then
-                If bNew Then pForm.BeginInvoke(OnDialog, pForm)
+                If bNew Then pForm.BeginInvoke(New Action(Sub()
+                                                              Try
+                                                                  OnDialog.Invoke(pForm)
+                                                              Catch ex As Exception
+                                                                  m_pFailure = ex : pForm.Close()
+                                                              End Try
+                                                          End Sub))
             ElseIf File IsNot Nothing AndAlso pForm.GetType().Name = "DialogForm" AndAlso pName IsNot Nothing Then
                 pName.Text = File
                 pForm.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
@@ -47,6 +55,7 @@ Public NotInheritable Class DialogAnswer
 
     Public Sub Dispose() Implements IDisposable.Dispose
         m_pTimer.Dispose()
+        If m_pFailure IsNot Nothing Then Throw New InvalidOperationException("OnDialog", m_pFailure)
     End Sub
 End Class
 

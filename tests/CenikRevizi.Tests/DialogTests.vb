@@ -69,6 +69,7 @@ Public Class DialogTests
     <Fact>
     Public Sub PriceListEditorSavesPricesFeesAndPercentageThenOffersNewDefault()
         Dim pMain As frmMain = MainWindow.Open(bLicensed:=True)
+        TypeIntoCell(pMain.data_1, 3, 0, "1")
         Dim pAnswer As New DialogAnswer(DialogResult.No, Nothing,
             Sub(f)
                 Dim d As frmDlgCenik = DirectCast(f, frmDlgCenik)
@@ -78,6 +79,7 @@ Public Class DialogTests
                 d.btnSaveVoltas.PerformClick()
                 d.udReCalculate.Value = -50
                 d.btnSaveAll.PerformClick()
+                d.btnSaveRecords.PerformClick()                  ' mřížka už ukazuje nové ceny
                 d.btnClose.PerformClick()
             End Sub)
         Using pAnswer
@@ -88,6 +90,16 @@ Public Class DialogTests
         Assert.Equal(51.0, pMain.data_1(4, 1).Value)          ' 101 * 0,5 zaokrouhleno nahoru
         Assert.Equal(35, pMain.data_8(2, 0).Value)
         Assert.Equal(CSTRING_APP_TITLE & " - [ neuložený ]", pMain.Text)
+
+        ' Uložení jako výchozí ceník nesmaže neuložené úpravy revize.
+        Using New DialogAnswer(DialogResult.Yes, Nothing,
+            Sub(f)
+                DirectCast(f, frmDlgCenik).btnSaveVoltas.PerformClick()
+                DirectCast(f, frmDlgCenik).btnClose.PerformClick()
+            End Sub)
+            ClickItem(pMain, "btnCenikEdit")
+        End Using
+        Assert.True(pMain.Revize.IsChanged)
     End Sub
 
     <Fact>
@@ -146,6 +158,8 @@ Public Class DialogTests
         Dim sRevize As String = Path.Combine(CSTRING_APP_USER_PATH, "a.rzf")
         Dim sCenik As String = Path.Combine(CSTRING_APP_USER_PATH, "b.rzc")
         File.WriteAllText(sRevize, "revize") : File.WriteAllText(sCenik, "cenik")
+        Dim sSameName As String = Path.Combine(m_strRoot, "a.rzf")
+        File.WriteAllText(sSameName, "jinde")
         Dim sArchive As String = Path.Combine(CSTRING_APP_USER_PATH, "archiv.rza")
         Dim nRows As Integer
         Dim pAnswer As New DialogAnswer(DialogResult.OK)
@@ -154,6 +168,7 @@ Public Class DialogTests
                 Dim d As frmArchive = DirectCast(f, frmArchive)
                 pAnswer.File = sRevize : d.btnAddFile.PerformClick()
                 d.btnAddFile.PerformClick()                      ' podruhé se nepřidá
+                pAnswer.File = sSameName : d.btnAddFile.PerformClick()   ' ani stejné jméno odjinud
                 pAnswer.File = sCenik : d.btnAddFile.PerformClick()
                 nRows = d.dataView.Rows.Count
                 d.checkDeleteAfter.Checked = True
@@ -183,22 +198,30 @@ Public Class DialogTests
             Next
         End Using
         Dim sListed As String() = Nothing
+        Dim nAfterNo, nAfterCancel As Integer
         Dim pAnswer As New DialogAnswer(DialogResult.Yes, sArchive)
         pAnswer.OnDialog =
             Sub(f)
                 Dim d As frmArchive = DirectCast(f, frmArchive)
                 sListed = d.dataView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).OrderBy(Function(n) n).ToArray()
                 pAnswer.Answer = DialogResult.OK : d.btnExtractAll.PerformClick()
-                pAnswer.Answer = DialogResult.Yes
+                d.btnExtractAll.PerformClick()                   ' soubory už ve složce jsou
                 Dim pRow As DataGridViewRow = d.dataView.Rows.Cast(Of DataGridViewRow).First(Function(r) "x.rzf".Equals(r.Cells(0).Value))
                 d.dataView.ClearSelection() : pRow.Selected = True
-                d.btnRemoveFile.PerformClick()
+                pAnswer.Answer = DialogResult.No : d.btnRemoveFile.PerformClick()
+                nAfterNo = d.dataView.Rows.Count
+                pAnswer.Answer = DialogResult.Yes : d.btnRemoveFile.PerformClick()
+                pAnswer.File = Nothing : pAnswer.Answer = DialogResult.Cancel : d.btnOpenArchive.PerformClick()
+                nAfterCancel = d.dataView.Rows.Count
                 d.btnCloseMe.PerformClick()
             End Sub
         Using pAnswer
             ClickItem(pMain, "btnArchiveOpen")
         End Using
         Assert.Equal({"x.rzf", "y.rzc"}, sListed)
+        Assert.Single(pAnswer.Texts.Where(Function(t) t.StartsWith("Vybrané soubory byly úspěšně extrahovány.")))
+        Assert.Equal(2, nAfterNo)
+        Assert.Equal(1, nAfterCancel)
         Assert.Equal("y.rzc", File.ReadAllText(Path.Combine(CSTRING_APP_USER_PATH, "y.rzc")))
         Using pZip As IO.Compression.ZipArchive = IO.Compression.ZipFile.OpenRead(sArchive)
             Assert.Equal({"y.rzc"}, pZip.Entries.Select(Function(z) z.Name))

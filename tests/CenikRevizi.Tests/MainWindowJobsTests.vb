@@ -31,6 +31,19 @@ Public Class MainWindowJobsTests
         Assert.Equal("200,00 Kč", pLabel(pMain, "lblCenaData"))
         Assert.Equal(CSTRING_APP_TITLE & " - [ Dražší ]", pMain.Text)
 
+        ' Ceník uložený s revizí není otevřený soubor ceníku: ten se nesmaže.
+        Dim pRevize As CRevize = NewBilling()
+        pRevize.Cenik.Work(1).Pocet = 2
+        Dim sBilling As String = Path.Combine(CSTRING_APP_USER_PATH, "Lhota.rzf")
+        pRevize.WriteToFile(sBilling)
+        Using New DialogAnswer(DialogResult.OK, sBilling)
+            ClickItem(pMain, "btnRevizeOpen")
+        End Using
+        Using New DialogAnswer(DialogResult.Yes)
+            ClickItem(pMain, "btnCenikDelete")
+        End Using
+        Assert.True(File.Exists(sFile))
+
         ClickItem(pMain, "btnCenikDefault")
         Assert.Equal(82.0, pMain.data_1(4, 0).Value)
         Assert.Equal("164,00 Kč", pLabel(pMain, "lblCenaData"))
@@ -133,5 +146,13 @@ Public Class MainWindowJobsTests
         Assert.Equal(3, pMain.Revize.Cenik.Work(92).Pocet)
         Assert.Equal(450D, pMain.data_7_1(5, 1).Value)
         Assert.Equal("450,00 Kč", pLabel(pMain, "lblCenaData"))
+
+        pMain.data_7_1.CurrentCell = pMain.data_7_1(1, 1)
+        Using New DialogAnswer(DialogResult.OK)
+            Invoke(pMain.data_7_1, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+        End Using
+        Assert.Equal("", pMain.Revize.Cenik.Work(92).Name)
+        Assert.Equal(0D, pMain.data_7_1(5, 1).Value)
+        Assert.Equal("0,00 Kč", pLabel(pMain, "lblCenaData"))
     End Sub
 End Class
