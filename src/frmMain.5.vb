@@ -413,8 +413,9 @@ Partial Public Class frmMain
 
             ' In the data_7 grids Delete clears the whole row (name, quantity, unit price) and prices
             ' it into its fixed slot; in the other grids it zeroes only the quantity. Either way the
-            ' totals are recalculated.
+            ' totals are recalculated, and the report counts as changed, as after typing.
             Case Keys.Delete
+                m_pRevize.IsChanged = True
                 If nTabIndex = data_7_1.TabIndex Or nTabIndex = data_7_2.TabIndex Then
                     Select Case nColumn
                         Case 1, 3, 4

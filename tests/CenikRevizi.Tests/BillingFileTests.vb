@@ -28,6 +28,12 @@ Public Class BillingFileTests
         Assert.Equal(CSTRING_APP_TITLE & " - [ uložený s revizí ]", pMain.Text)
         Assert.Equal("Obec Lhota", pMain.Revize.Odberatel.Name)
         Assert.False(pMain.Revize.IsChanged)
+
+        ' Smazání množství je úprava, kterou je třeba uložit.
+        pMain.data_1.CurrentCell = pMain.data_1(3, 1)
+        Invoke(pMain.data_1, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+        Assert.Equal(0, pMain.data_1(3, 1).Value)
+        Assert.True(pMain.Revize.IsChanged)
     End Sub
 
     <Fact>
