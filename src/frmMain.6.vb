@@ -347,8 +347,8 @@ Partial Public Class frmMain
                 pFileName = System.IO.Path.GetFileNameWithoutExtension(dlgSaveFile.FileName)
 
                 ' These names are states of Cenik.Name, so a file saved under one of them would be
-                ' read as that state. The comparison is case-sensitive.
-                If pFileName.Equals("neuložený") Or pFileName.Equals("výchozí") Or pFileName.Equals("default") Then
+                ' read as that state. The comparison ignores letter case, as the open does for default.
+                If pFileName.ToUpper.Equals("NEULOŽENÝ") Or pFileName.ToUpper.Equals("VÝCHOZÍ") Or pFileName.ToUpper.Equals("DEFAULT") Then
                     MsgBoxErrEntryValue("<div><b>Název souboru není platný !</b></div><div>Nesmí být totožný se jmény</div><div>'Default','Výchozí' nebo 'Neuložený'.</div>")
                     Exit Sub
                 Else
@@ -426,6 +426,7 @@ Partial Public Class frmMain
         ' to an integer tab index.
         pFrm.tabClient.SelectedTabIndex = pBtn.Tag
         pFrm.ShowDialog(Me)
+        pFrm.Dispose()
     End Sub
     '-----------------------------------------------------------------------------------------------------------------------------------
     Private Sub pOpenRevizeFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRevizeOpen.Click, btnAppRevizeOpen.Click
@@ -517,13 +518,14 @@ Partial Public Class frmMain
             If pDlgRes = Windows.Forms.DialogResult.OK Then
 
                 pFileName = System.IO.Path.GetFileNameWithoutExtension(dlgSaveFile.FileName)
-                ' A reserved name gets one more save dialog. Cancelling that dialog saves nothing.
-                If pFileName.Equals("Beze jména") Then
+                ' A reserved name gets the save dialog again until another name is picked. Cancelling
+                ' that dialog saves nothing.
+                Do While pFileName.Equals("Beze jména")
                     MsgBoxErrEntryValue("<div><b>Název souboru není platný !</b></div>" & vbCrLf & "<div>Nesmí být totožný se jménem 'Beze jména'.</div>")
                     pDlgRes = ShowSaveFileDialog(dlgSaveFile, Me, "soubory revizních zpráv|*.rzf", "rzf", 1)
                     If pDlgRes <> Windows.Forms.DialogResult.OK Then Exit Sub
                     pFileName = System.IO.Path.GetFileNameWithoutExtension(dlgSaveFile.FileName)
-                End If
+                Loop
 
                 m_pRevizeFileName = dlgSaveFile.FileName
                 m_pRevize.WriteToFile(m_pRevizeFileName)

@@ -123,7 +123,7 @@ Partial Public Class frmMain
             ' Hromosvod has a single grid, so it gets a centred heading and no indented
             ' subheading.
             cursor.WriteLine("<tr style='height:13.84pt;'>" & _
-                             "<td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_2.Text & "</td></tr")
+                             "<td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_2.Text & "</td></tr>")
             pWriteWorkToHTML(cursor, data_2)
         End If
         'Zařízení
@@ -133,23 +133,23 @@ Partial Public Class frmMain
             ' does not short-circuit, so the condition above calls pIsGridRelevat on every grid.
             cursor.WriteLine("<tr style='height:13.84pt;'><td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_3.Text & "</td></tr>")
             If pIsGridRelevat(data_3_1) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_1.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_1.Text & "</td></tr>")
                 pWriteWorkToHTML(cursor, data_3_1)
             End If
             If pIsGridRelevat(data_3_2) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_2.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_2.Text & "</td></tr>")
                 pWriteWorkToHTML(cursor, data_3_2)
             End If
             If pIsGridRelevat(data_3_3) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_3.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_3.Text & "</td></tr>")
                 pWriteWorkToHTML(cursor, data_3_3)
             End If
             If pIsGridRelevat(data_3_4) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_4.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_4.Text & "</td></tr>")
                 pWriteWorkToHTML(cursor, data_3_4)
             End If
             If pIsGridRelevat(data_3_5) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_5.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_5.Text & "</td></tr>")
                 pWriteWorkToHTML(cursor, data_3_5)
             End If
         End If
@@ -160,62 +160,62 @@ Partial Public Class frmMain
             ' both the Or condition and the block list, otherwise its rows are never printed.
             cursor.WriteLine("<tr style='height:13.84pt;'><td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_4.Text)
             If pIsGridRelevat(data_4_1) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_1.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_1.Text & "</td></tr>")
                 pWriteWorkToHTML(cursor, data_4_1)
             End If
             If pIsGridRelevat(data_4_2) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_2.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_2.Text & "</td></tr>")
                 pWriteWorkToHTML(cursor, data_4_2)
             End If
             If pIsGridRelevat(data_4_3) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_3.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_3.Text & "</td></tr>")
                 pWriteWorkToHTML(cursor, data_4_3)
             End If
             If pIsGridRelevat(data_4_4) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_4.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_4.Text & "</td></tr>")
                 pWriteWorkToHTML(cursor, data_4_4)
             End If
             If pIsGridRelevat(data_4_5) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_5.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_5.Text & "</td></tr>")
                 pWriteWorkToHTML(cursor, data_4_5)
             End If
             If pIsGridRelevat(data_4_6) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_6.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_6.Text & "</td></tr>")
                 pWriteWorkToHTML(cursor, data_4_6)
             End If
             If pIsGridRelevat(data_4_7) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_7.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_7.Text & "</td></tr>")
                 pWriteWorkToHTML(cursor, data_4_7)
             End If
             If pIsGridRelevat(data_4_8) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_8.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_8.Text & "</td></tr>")
                 pWriteWorkToHTML(cursor, data_4_8)
             End If
             If pIsGridRelevat(data_4_9) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_9.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_9.Text & "</td></tr>")
                 pWriteWorkToHTML(cursor, data_4_9)
             End If
             If pIsGridRelevat(data_4_10) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_10.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_10.Text & "</td></tr>")
                 pWriteWorkToHTML(cursor, data_4_10)
             End If
         End If
         'Nábytek a svítidlo
         If pIsGridRelevat(data_5) Then
             ' Nábytek a svítidlo is a single-grid section like Hromosvod.
-            cursor.WriteLine("<tr style='height:13.84pt;'><td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_5.Text & "</td></tr")
+            cursor.WriteLine("<tr style='height:13.84pt;'><td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_5.Text & "</td></tr>")
             pWriteWorkToHTML(cursor, data_5)
         End If
         'Přenosné el stroje
         If pIsGridRelevat(data_6_1) Or pIsGridRelevat(data_6_2) Then
             ' This is the same two-level pattern as Zařízení, with two subgrids.
-            cursor.WriteLine("<tr style='height:13.84pt;'><td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_6.Text & "</td></tr")
+            cursor.WriteLine("<tr style='height:13.84pt;'><td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_6.Text & "</td></tr>")
             If pIsGridRelevat(data_6_1) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_6_1.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_6_1.Text & "</td></tr>")
                 pWriteWorkToHTML(cursor, data_6_1)
             End If
             If pIsGridRelevat(data_6_2) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_6_2.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_6_2.Text & "</td></tr>")
                 pWriteWorkToHTML(cursor, data_6_2)
             End If
         End If
@@ -223,13 +223,13 @@ Partial Public Class frmMain
         If pIsGridRelevat(data_7_1) Or pIsGridRelevat(data_7_2) Then
             ' The Zdroje grids are written through pWriteWorkToHTMLFromIndex, not
             ' pWriteWorkToHTML. Keep that call when editing this section.
-            cursor.WriteLine("<tr style='height:13.84pt;'><td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_7.Text & "</td></tr")
+            cursor.WriteLine("<tr style='height:13.84pt;'><td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_7.Text & "</td></tr>")
             If pIsGridRelevat(data_7_1) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_7_1.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_7_1.Text & "</td></tr>")
                 pWriteWorkToHTMLFromIndex(cursor, data_7_1)
             End If
             If pIsGridRelevat(data_7_2) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_7_2.Text & "</td></tr")
+                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_7_2.Text & "</td></tr>")
                 pWriteWorkToHTMLFromIndex(cursor, data_7_2)
             End If
         End If
@@ -505,7 +505,7 @@ Partial Public Class frmMain
             Dim pzWork As CWork = m_pRevize.Cenik.Works.Item(i)
 
             If pzWork.IsRelevant = True Then
-                pText += " plus pomocné práce "
+                pText += " plus pomocné práce"
                 Exit For
             End If
         Next
@@ -517,7 +517,7 @@ Partial Public Class frmMain
             Dim pzWork As CWork = m_pRevize.Cenik.Works.Item(i)
 
             If pzWork.IsRelevant = True Then
-                pText += "a materiál. "
+                pText += " a materiál. "
                 Exit For
             End If
         Next
