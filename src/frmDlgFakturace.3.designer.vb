@@ -1,4 +1,0 @@
-Partial Class frmDlgFakturace
-    Inherits DevComponents.DotNetBar.OfficeForm
-
-End Class
