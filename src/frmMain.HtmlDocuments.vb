@@ -1,9 +1,6 @@
-Imports System.Data.SqlClient
 Imports DevComponents.DotNetBar
 Imports DevComponents.Editors
 Imports DevComponents.DotNetBar.Controls
-Imports CenikRevizi.SharedControls
-Imports CenikRevizi.SQLControl
 
 Partial Public Class frmMain
     Inherits RibbonForm

@@ -1,8 +1,6 @@
 Imports DevComponents.DotNetBar
 Imports DevComponents.Editors
-Imports CenikRevizi.clsTables
 Imports DevComponents.DotNetBar.Metro
-Imports CenikRevizi.EvidencePriceList
 Partial Public Class frmMain
     Inherits DevComponents.DotNetBar.RibbonForm
 
