@@ -9,7 +9,7 @@ Imports Microsoft.Win32
 Partial Public Class frmMain
     Inherits DevComponents.DotNetBar.RibbonForm
 
-#Region "Promìnné"
+#Region "Proměnné"
 
 #End Region
 #Region "Formsová Metoda"
@@ -28,18 +28,18 @@ Partial Public Class frmMain
     ''' The Iris label fills the status bar minus a fixed 315 pixels left for the other items.
     ''' </summary>
     Private Sub frmMain_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
-        'Pøi zmìnì rozmìru okna je tøeba pøizpùsobit šíøku Irisové lùty
+        'Při změně rozměru okna je třeba přizpůsobit šířku Irisové lůty
         lblIris.Width = statusBar.Width - 315
     End Sub
 
     Private Sub frmMain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        'zùstane nastaven poslední styl prostøedí
+        'zůstane nastaven poslední styl prostředí
         Dim pData As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\GALVAVIO s.r.o.\Revizní ceník 2016")
         Try
             ' The theme is saved on every close, so the next start can restore the last style.
             pData.SetValue("Theme", styleManager.ManagerStyle)
         Finally
-            'Vyvoláním pData.close logicky deklarované klíèe uvolní cpu a ostatní zdroje
+            'Vyvoláním pData.close logicky deklarované klíče uvolní cpu a ostatní zdroje
             pData.Close()
         End Try
     End Sub
@@ -53,18 +53,18 @@ Partial Public Class frmMain
             ' Files move only while the user directory does not yet exist. Once it is created,
             ' later starts never move anything again.
             If Not (System.IO.Directory.Exists(CSTRING_APP_USER_PATH)) Then
-                'dokud nebyl vytvoøen adresáø, nemuselo být nic pøesunuto
+                'dokud nebyl vytvořen adresář, nemuselo být nic přesunuto
 
-                'Vytvoøení adresáøe a pøesunutí dat
+                'Vytvoření adresáře a přesunutí dat
                 System.IO.Directory.CreateDirectory(CSTRING_APP_USER_PATH)
 
                 'Project->shared->modul
                 Dim pSourceData As DirectoryInfo = New DirectoryInfo(CSTRING_APP_DATA_PATH)
-                '-pøesun .rzf
+                '-přesun .rzf
                 For Each resordFile As System.IO.FileInfo In pSourceData.GetFiles("*.rzf")
                     resordFile.MoveTo(CSTRING_APP_USER_PATH & "\" & resordFile.Name)
                 Next
-                '-pøesun .rzc
+                '-přesun .rzc
                 For Each resordFile As System.IO.FileInfo In pSourceData.GetFiles("*.rzc")
                     ' default.rzc always stays in the data directory. Every other .rzc file and
                     ' every .rzf file moves to the user directory.
@@ -75,7 +75,7 @@ Partial Public Class frmMain
             End If
         End If
 
-        'pokud aplikace není plná, pøi prvním aktivaci se musí spustit
+        'pokud aplikace není plná, při prvním aktivaci se musí spustit
         If (m_pFirstActivate = True) And (m_pIsAppFull = False) Then
             m_pFirstActivate = False
             If MsgBoxErrAppDemo() = Windows.Forms.DialogResult.Yes Then
