@@ -14,10 +14,10 @@ Partial Public Class frmMain
     ''' </summary>
     Private Function pWriteHTMLFileRevize() As Boolean
         'Header
-        Dim cursor As IO.StringWriter = New IO.StringWriter
+        Dim stream As IO.StringWriter = New IO.StringWriter
         ' The doctype and the windows-1250 charset meta are repeated word for word in
         ' pWriteHTMLFileFactura. Change both together so the two documents render the same way.
-        cursor.WriteLine("<!DOCTYPE HTML PUBLIC " & Chr(34) & "-//W3C//DTD HTML 4.01//EN" & Chr(34) & _
+        stream.WriteLine("<!DOCTYPE HTML PUBLIC " & Chr(34) & "-//W3C//DTD HTML 4.01//EN" & Chr(34) & _
                   " " & Chr(34) & "http://www.w3.org/TR/html4/strict.dtd" & Chr(34) & ">" & _
                   "<html>" & _
                   "<head>" & _
@@ -27,7 +27,7 @@ Partial Public Class frmMain
         ' Nothing is written between the two WriteLine calls, so the page title is empty. The tr*
         ' classes are bold heading cells and the td* classes are plain value cells. The same
         ' stylesheet is copied into the invoice, so keep the two in step.
-        cursor.WriteLine("</title>" & _
+        stream.WriteLine("</title>" & _
                   "<style type = 'text/css'><!--" & _
                   ".BodyCenter {font-family:'Segoe UI';font-weight:normal;text-align:left;}" & _
                   ".tdQuote {padding-left:5px;vertical-align:top;}" & _
@@ -42,13 +42,13 @@ Partial Public Class frmMain
 
         ' white-space:nowrap keeps every cell on one line. With table-layout:fixed and widths in
         ' pt, any text longer than its column is not wrapped.
-        cursor.WriteLine("<body class='BodyCenter' style='background-color:white;color:black;font-size:10pt;font-style:normal;vertical-align:middle;white-space:nowrap;'>")
+        stream.WriteLine("<body class='BodyCenter' style='background-color:white;color:black;font-size:10pt;font-style:normal;vertical-align:middle;white-space:nowrap;'>")
 
         'Nadpis
-        cursor.WriteLine("<div align=" & Chr(34) & "center" & Chr(34) & " style = 'font-weight:bold;'>Fakturační podklad k úkonům provedeným při revizi elektrických zařízení a hromosvodu</div><br>")
+        stream.WriteLine("<div align=" & Chr(34) & "center" & Chr(34) & " style = 'font-weight:bold;'>Fakturační podklad k úkonům provedeným při revizi elektrických zařízení a hromosvodu</div><br>")
 
         'Přehled odběratele
-        cursor.WriteLine("<table class='faktura' align=" & Chr(34) & "center" & Chr(34) & _
+        stream.WriteLine("<table class='faktura' align=" & Chr(34) & "center" & Chr(34) & _
                          " cellpadding='0' cellspacing='0' style='width:655.18pt; table-layout:fixed;'>" & _
                          "<col class='trLeft' style ='width:55.26pt;'>" & _
                          "<col class='tdLeft' style ='width:272.33pt;'>" & _
@@ -57,7 +57,7 @@ Partial Public Class frmMain
         ' The customer table has five columns: 55.26 + 272.33 + 2 × 55.26 + 217.07 = 655.18pt,
         ' which is the table width. The colspan values below (4, 2) assume this column count.
         ' Dates use dd.MM.yyyy, so day and month always take two digits.
-        cursor.WriteLine("<tr style='height:13.84pt;'>" & _
+        stream.WriteLine("<tr style='height:13.84pt;'>" & _
                          "<td class='trLeft'>Firma</td>" & _
                          "<td class='tdLeft'colspan = '4' rowspan ='1'>" & m_pRevize.Odberatel.Name & "</td>" & _
                          "</tr>" & _
@@ -90,7 +90,7 @@ Partial Public Class frmMain
                          "</table><br>")
 
         'Provedené práce 107001 - 107009 - Revize - Ceník
-        cursor.WriteLine("<table align=" & Chr(34) & "center" & Chr(34) & " border='1' cellpadding='0' cellspacing='0' style='width:647.25pt; table-layout:fixed; border-collapse:collapse;'>" & _
+        stream.WriteLine("<table align=" & Chr(34) & "center" & Chr(34) & " border='1' cellpadding='0' cellspacing='0' style='width:647.25pt; table-layout:fixed; border-collapse:collapse;'>" & _
                          "<col style ='width:55.26pt;'>" & _
                          "<col style ='width:315.73pt;'>" & _
                          "<col span='2' style ='width:55.26pt;'>" & _
@@ -109,45 +109,45 @@ Partial Public Class frmMain
             ' A section heading spans all six work columns and is written only when pIsGridRelevat
             ' accepts the grid. A grid that is not relevant leaves neither a heading nor rows.
             ' pWriteWorkToHTML then appends that grid's rows to the same table.
-            cursor.WriteLine("<tr style='height:13.84pt;'>" & _
+            stream.WriteLine("<tr style='height:13.84pt;'>" & _
                              "<td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_1.Text & "</td></tr>" & _
                              "<tr style='height:13.84pt;'>" & _
                              "<td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_1_1.Text & "</td></tr>")
-            pWriteWorkToHTML(cursor, data_1)
+            pWriteWorkToHTML(stream, data_1)
         End If
         'Hromosvod
         If pIsGridRelevat(data_2) Then
             ' Hromosvod has a single grid, so it gets a centred heading and no indented
             ' subheading.
-            cursor.WriteLine("<tr style='height:13.84pt;'>" & _
+            stream.WriteLine("<tr style='height:13.84pt;'>" & _
                              "<td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_2.Text & "</td></tr>")
-            pWriteWorkToHTML(cursor, data_2)
+            pWriteWorkToHTML(stream, data_2)
         End If
         'Zařízení
         If pIsGridRelevat(data_3_1) Or pIsGridRelevat(data_3_2) Or pIsGridRelevat(data_3_3) Or pIsGridRelevat(data_3_4) Or pIsGridRelevat(data_3_5) Then
             ' The parent heading is written once when at least one of the five subgrids is
             ' relevant. Each indented subheading below is written only for its own grid. VB's Or
             ' does not short-circuit, so the condition above calls pIsGridRelevat on every grid.
-            cursor.WriteLine("<tr style='height:13.84pt;'><td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_3.Text & "</td></tr>")
+            stream.WriteLine("<tr style='height:13.84pt;'><td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_3.Text & "</td></tr>")
             If pIsGridRelevat(data_3_1) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_1.Text & "</td></tr>")
-                pWriteWorkToHTML(cursor, data_3_1)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_1.Text & "</td></tr>")
+                pWriteWorkToHTML(stream, data_3_1)
             End If
             If pIsGridRelevat(data_3_2) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_2.Text & "</td></tr>")
-                pWriteWorkToHTML(cursor, data_3_2)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_2.Text & "</td></tr>")
+                pWriteWorkToHTML(stream, data_3_2)
             End If
             If pIsGridRelevat(data_3_3) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_3.Text & "</td></tr>")
-                pWriteWorkToHTML(cursor, data_3_3)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_3.Text & "</td></tr>")
+                pWriteWorkToHTML(stream, data_3_3)
             End If
             If pIsGridRelevat(data_3_4) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_4.Text & "</td></tr>")
-                pWriteWorkToHTML(cursor, data_3_4)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_4.Text & "</td></tr>")
+                pWriteWorkToHTML(stream, data_3_4)
             End If
             If pIsGridRelevat(data_3_5) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_5.Text & "</td></tr>")
-                pWriteWorkToHTML(cursor, data_3_5)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_3_5.Text & "</td></tr>")
+                pWriteWorkToHTML(stream, data_3_5)
             End If
         End If
         'Instalace a vnitřní prostory
@@ -155,87 +155,87 @@ Partial Public Class frmMain
             Or pIsGridRelevat(data_4_6) Or pIsGridRelevat(data_4_7) Or pIsGridRelevat(data_4_8) Or pIsGridRelevat(data_4_9) Or pIsGridRelevat(data_4_10) Then
             ' This is the same pattern for ten subgrids. Adding a data_4_n grid means extending
             ' both the Or condition and the block list, otherwise its rows are never printed.
-            cursor.WriteLine("<tr style='height:13.84pt;'><td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_4.Text)
+            stream.WriteLine("<tr style='height:13.84pt;'><td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_4.Text)
             If pIsGridRelevat(data_4_1) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_1.Text & "</td></tr>")
-                pWriteWorkToHTML(cursor, data_4_1)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_1.Text & "</td></tr>")
+                pWriteWorkToHTML(stream, data_4_1)
             End If
             If pIsGridRelevat(data_4_2) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_2.Text & "</td></tr>")
-                pWriteWorkToHTML(cursor, data_4_2)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_2.Text & "</td></tr>")
+                pWriteWorkToHTML(stream, data_4_2)
             End If
             If pIsGridRelevat(data_4_3) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_3.Text & "</td></tr>")
-                pWriteWorkToHTML(cursor, data_4_3)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_3.Text & "</td></tr>")
+                pWriteWorkToHTML(stream, data_4_3)
             End If
             If pIsGridRelevat(data_4_4) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_4.Text & "</td></tr>")
-                pWriteWorkToHTML(cursor, data_4_4)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_4.Text & "</td></tr>")
+                pWriteWorkToHTML(stream, data_4_4)
             End If
             If pIsGridRelevat(data_4_5) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_5.Text & "</td></tr>")
-                pWriteWorkToHTML(cursor, data_4_5)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_5.Text & "</td></tr>")
+                pWriteWorkToHTML(stream, data_4_5)
             End If
             If pIsGridRelevat(data_4_6) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_6.Text & "</td></tr>")
-                pWriteWorkToHTML(cursor, data_4_6)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_6.Text & "</td></tr>")
+                pWriteWorkToHTML(stream, data_4_6)
             End If
             If pIsGridRelevat(data_4_7) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_7.Text & "</td></tr>")
-                pWriteWorkToHTML(cursor, data_4_7)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_7.Text & "</td></tr>")
+                pWriteWorkToHTML(stream, data_4_7)
             End If
             If pIsGridRelevat(data_4_8) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_8.Text & "</td></tr>")
-                pWriteWorkToHTML(cursor, data_4_8)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_8.Text & "</td></tr>")
+                pWriteWorkToHTML(stream, data_4_8)
             End If
             If pIsGridRelevat(data_4_9) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_9.Text & "</td></tr>")
-                pWriteWorkToHTML(cursor, data_4_9)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_9.Text & "</td></tr>")
+                pWriteWorkToHTML(stream, data_4_9)
             End If
             If pIsGridRelevat(data_4_10) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_10.Text & "</td></tr>")
-                pWriteWorkToHTML(cursor, data_4_10)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_4_10.Text & "</td></tr>")
+                pWriteWorkToHTML(stream, data_4_10)
             End If
         End If
         'Nábytek a svítidlo
         If pIsGridRelevat(data_5) Then
             ' Nábytek a svítidlo is a single-grid section like Hromosvod.
-            cursor.WriteLine("<tr style='height:13.84pt;'><td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_5.Text & "</td></tr>")
-            pWriteWorkToHTML(cursor, data_5)
+            stream.WriteLine("<tr style='height:13.84pt;'><td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_5.Text & "</td></tr>")
+            pWriteWorkToHTML(stream, data_5)
         End If
         'Přenosné el stroje
         If pIsGridRelevat(data_6_1) Or pIsGridRelevat(data_6_2) Then
             ' This is the same two-level pattern as Zařízení, with two subgrids.
-            cursor.WriteLine("<tr style='height:13.84pt;'><td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_6.Text & "</td></tr>")
+            stream.WriteLine("<tr style='height:13.84pt;'><td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_6.Text & "</td></tr>")
             If pIsGridRelevat(data_6_1) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_6_1.Text & "</td></tr>")
-                pWriteWorkToHTML(cursor, data_6_1)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_6_1.Text & "</td></tr>")
+                pWriteWorkToHTML(stream, data_6_1)
             End If
             If pIsGridRelevat(data_6_2) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_6_2.Text & "</td></tr>")
-                pWriteWorkToHTML(cursor, data_6_2)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_6_2.Text & "</td></tr>")
+                pWriteWorkToHTML(stream, data_6_2)
             End If
         End If
         'Zdroje
         If pIsGridRelevat(data_7_1) Or pIsGridRelevat(data_7_2) Then
             ' The Zdroje grids are written through pWriteWorkToHTMLFromIndex, not
             ' pWriteWorkToHTML. Keep that call when editing this section.
-            cursor.WriteLine("<tr style='height:13.84pt;'><td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_7.Text & "</td></tr>")
+            stream.WriteLine("<tr style='height:13.84pt;'><td class='trCenter' colspan = '6' rowspan ='1'>" & lblData_7.Text & "</td></tr>")
             If pIsGridRelevat(data_7_1) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_7_1.Text & "</td></tr>")
-                pWriteWorkToHTMLFromIndex(cursor, data_7_1)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_7_1.Text & "</td></tr>")
+                pWriteWorkToHTMLFromIndex(stream, data_7_1)
             End If
             If pIsGridRelevat(data_7_2) Then
-                cursor.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_7_2.Text & "</td></tr>")
-                pWriteWorkToHTMLFromIndex(cursor, data_7_2)
+                stream.WriteLine("<tr style='height:13.84pt;'><td class='trIndent' colspan = '6' rowspan ='1'>" & lblData_7_2.Text & "</td></tr>")
+                pWriteWorkToHTMLFromIndex(stream, data_7_2)
             End If
         End If
         ' This closes the work table. Every section above appends rows to it, so nothing may write
         ' a row after this line.
-        cursor.WriteLine("</table><br>")
+        stream.WriteLine("</table><br>")
 
         'Ceny celkem a koeff. + Rekapitulace Voltas
-        cursor.WriteLine("<table align=" & Chr(34) & "center" & Chr(34) & " cellpadding='0' cellspacing='0' style='width:655.13pt; table-layout:fixed;'>" & _
+        stream.WriteLine("<table align=" & Chr(34) & "center" & Chr(34) & " cellpadding='0' cellspacing='0' style='width:655.13pt; table-layout:fixed;'>" & _
                          "<col style ='width:55.26pt;'>" & _
                          "<col style ='width:315.73pt;'>" & _
                          "<col span='2' style ='width:55.26pt;'>" & _
@@ -248,7 +248,7 @@ Partial Public Class frmMain
         ' amounts. CDbl gives 0 for an empty (Nothing) cell and throws on non-numeric text. "C"
         ' formats with the current culture's currency. lblCenaCelkemData is shown both as "Celkem"
         ' and as "Cena celkem (bez DPH)". The invoiced amount comes from Faktura.Cena instead.
-        cursor.WriteLine("<td class='trRight' colspan = '5' rowspan ='1'>Celkem :</td>" & _
+        stream.WriteLine("<td class='trRight' colspan = '5' rowspan ='1'>Celkem :</td>" & _
                          "<td class='trRight'>" & lblCenaCelkemData.Text & "</td></tr>" & _
                          "<tr style='height:13.84pt;'>" & _
                          "<td class='trIndent' colspan = '6' rowspan ='1'>Násobící koeficient :</td></tr>" & _
@@ -295,13 +295,13 @@ Partial Public Class frmMain
                          "<tr style='height:13.84pt;'><td></td><td class='tdLeft'>Práci provedl a účtuje</td><td></td><td></td><td class='tdCenter'>Odběratel</td></tr></table>")
 
         ' Closes the document opened by the header.
-        cursor.WriteLine("</body></html>")
+        stream.WriteLine("</body></html>")
 
         ' Assigning DocumentText makes the WebBrowser navigate to the string, and the page loads
         ' asynchronously. ToString has already returned its own string, so closing the writer
         ' afterwards does not affect what is shown.
-        Me.browserView.DocumentText = cursor.ToString()
-        cursor.Close()
+        Me.browserView.DocumentText = stream.ToString()
+        stream.Close()
 
         ' Every path through this function that does not throw returns True. An exception while
         ' building the page propagates to the caller.
@@ -361,15 +361,15 @@ Partial Public Class frmMain
     ''' </summary>
     Private Function pWriteHTMLFileFactura() As Boolean
         'Hlavicka
-        Dim cursor As IO.StringWriter = New IO.StringWriter
-        cursor.WriteLine("<!DOCTYPE HTML PUBLIC " & Chr(34) & "-//W3C//DTD HTML 4.01//EN" & Chr(34) & _
+        Dim stream As IO.StringWriter = New IO.StringWriter
+        stream.WriteLine("<!DOCTYPE HTML PUBLIC " & Chr(34) & "-//W3C//DTD HTML 4.01//EN" & Chr(34) & _
                          " " & Chr(34) & "http://www.w3.org/TR/html4/strict.dtd" & Chr(34) & ">" & _
                          "<html>" & _
                          "<head>" & _
                          "<meta http-equiv=Content-Type content=" & Chr(34) & "text/html; charset=windows-1250" & Chr(34) & ">" & _
                          "<meta http-equiv=" & Chr(34) & "Content-Style-Type" & Chr(34) & " content=" & Chr(34) & "text/css" & Chr(34) & ">" & _
                          "<title>")
-        cursor.WriteLine("</title>" & _
+        stream.WriteLine("</title>" & _
                          "<style type = 'text/css'><!--" & _
                          ".BodyCenter {font-family:'Segoe UI';font-weight:normal;text-align:left;}" & _
                          ".tdQuote {padding-left:5px;vertical-align:top;}" & _
@@ -382,11 +382,11 @@ Partial Public Class frmMain
                          ".tdRight {padding-right:5px;text-align:right;} " & _
                          "--></style></head>")
 
-        cursor.WriteLine("<body class='BodyCenter' style='background-color:white;color:black;font-size:10pt;font-style:normal;vertical-align:middle;white-space:nowrap;'>")
+        stream.WriteLine("<body class='BodyCenter' style='background-color:white;color:black;font-size:10pt;font-style:normal;vertical-align:middle;white-space:nowrap;'>")
 
         ' The invoice table has five columns: 178.39 + 2 × 177.59 + 157.87 + 19.73 = 711.17pt,
         ' which is the table width. Every colspan = '5' row below spans all of them.
-        cursor.WriteLine("<div>" & _
+        stream.WriteLine("<div>" & _
                          "<table align=" & Chr(34) & "center" & Chr(34) & " cellpadding='0' cellspacing='0' style='width:711.17pt; table-layout:fixed;'>" & _
                          "<col style ='width:178.39pt;'>" & _
                          "<col span='2' style ='width:177.59pt;'>" & _
@@ -395,7 +395,7 @@ Partial Public Class frmMain
                          "<tr style='height:13.84pt;'></tr>")
 
         'Číslo faktury a dodavatel
-        cursor.WriteLine("<tr style='height:13.84pt;'>" & _
+        stream.WriteLine("<tr style='height:13.84pt;'>" & _
                          "<td class='trRight' colspan = '3' rowspan ='1' style='font-size:12pt'>FAKTURA - daňový doklad</td>" & _
                          "<td class='tdRight' colspan = '2'> číslo " & m_pRevize.Faktura.Cislo & "</td>" & _
                          "</tr>" & _
@@ -439,7 +439,7 @@ Partial Public Class frmMain
                          "</tr>")
 
         'Odberatel
-        cursor.WriteLine("<tr  style='height:13.84pt;'></tr>" & _
+        stream.WriteLine("<tr  style='height:13.84pt;'></tr>" & _
                          "<tr style='height:29.13pt;'>" & _
                          "<td class='trIndent' colspan = '5' rowspan ='1'>Odběratel</td>" & _
                          "</tr>" & _
@@ -466,7 +466,7 @@ Partial Public Class frmMain
 
         ' Issue, due and taxable-supply dates all use dd.MM.yyyy. The payment form is turned into
         ' text by CFaktura.UhradaToString.
-        cursor.WriteLine("<tr style='height:13.84pt;'>" & _
+        stream.WriteLine("<tr style='height:13.84pt;'>" & _
                           "<td colspan = '5' rowspan ='1'></td>" & _
                           "</tr>" & _
                           "<tr style='height:13.84pt;'>" & _
@@ -521,7 +521,7 @@ Partial Public Class frmMain
 
         ' Faktura.Text follows the generated sentence after one space. When Faktura.Text is empty,
         ' the cell ends with that trailing space.
-        cursor.WriteLine("<tr style='height:58.26pt;'>" & _
+        stream.WriteLine("<tr style='height:58.26pt;'>" & _
                          "<td class='tdQuote' colspan = '5' rowspan ='1'>" & pText & " " & m_pRevize.Faktura.Text & "</td>" & _
                          "</tr>" & _
                          "<tr style='height:13.84pt;'>" & _
@@ -534,7 +534,7 @@ Partial Public Class frmMain
         ' 210. Only the gross total is rounded up to a whole unit: 1000.40 + 210.08 = 1210.48,
         ' shown as 1211. The net lines come from label text, while VAT is computed from
         ' Faktura.Cena, so the labels must match that value for the rows to add up.
-        cursor.WriteLine("<tr style='height:13.84pt;'>" & _
+        stream.WriteLine("<tr style='height:13.84pt;'>" & _
                          "<td class='tdLeft' colspan = '3' rowspan ='1'>Cena celkem bez DPH</td>" & _
                          "<td class='tdRight' colspan = '2'>" & lblCenaCelkemData.Text & "</td>" & _
                          "<td></td>" & _
@@ -565,7 +565,7 @@ Partial Public Class frmMain
 
         ' The empty rows are fixed-height spacers that leave room for the stamp and signature
         ' above the dotted line.
-        cursor.WriteLine("<tr style='height:58.26pt;'>" & _
+        stream.WriteLine("<tr style='height:58.26pt;'>" & _
                          "</tr>" & _
                          "<tr style='height:58.26pt;'>" & _
                          "</tr>" & _
@@ -584,9 +584,9 @@ Partial Public Class frmMain
 
         ' This loads the invoice the same way as the billing statement: the browser renders the
         ' string asynchronously, and the writer is closed afterwards.
-        Me.browserView.DocumentText = cursor.ToString()
+        Me.browserView.DocumentText = stream.ToString()
 
-        cursor.Close()
+        stream.Close()
 
         Return True
     End Function
