@@ -199,9 +199,7 @@ Module SharedMain
 
     End Function
     Public Function SplitStringsFromLine(ByRef strLine As String) As String()
-        Dim _strarray() As String = Split(strLine, CSTRING_SPLITTER)
-
-        Return _strarray
+        Return Split(strLine, CSTRING_SPLITTER)
     End Function
 
 #Region "File_Function"

@@ -147,7 +147,7 @@ Public Class frmDlgCenik
                 ' The control's range is -100 to +100, so the factor runs from 0 to 2. For
                 ' example, +10 gives 1.1, and a price of 123 becomes Ceiling(135.3) = 136. At -100
                 ' every price becomes 0.
-                Dim dMOD As Double = CDbl(1 + (Me.udReCalculate.Value / 100))
+                Dim dMOD As Double = 1 + (Me.udReCalculate.Value / 100)
                 For nIndex As Integer = 1 To .Count
                     ' Ceiling rounds up even when prices are lowered. For example, -10 % of 15
                     ' gives 13.5, which is saved as 14.
