@@ -690,7 +690,7 @@ Public Class CCenik
     Public Sub WriteToFile(strFile As String)
         Dim osr As System.IO.StringWriter = New System.IO.StringWriter
         Dim nCounter As Integer = 0
-        osr.WriteLine(":WORKS:")
+        osr.WriteLine(CSTRING_WORKS)
         With m_pCWorks
             For nCounter = 1 To .Count
                 With .Work(nCounter)
@@ -703,7 +703,7 @@ Public Class CCenik
                 End With
             Next
         End With
-        osr.WriteLine(":VOLTAS:")
+        osr.WriteLine(CSTRING_VOLTAS)
         With m_pCVoltas
             For nCounter = 1 To .Count
                 With .Volta(nCounter)
@@ -713,7 +713,7 @@ Public Class CCenik
                 End With
             Next
         End With
-        osr.WriteLine(":END:")
+        osr.WriteLine(CSTRING_END)
         WriteToCipherFile(osr.ToString, strFile, CSTRING_PASSWORD_DEFAULT)
         osr.Close()
     End Sub
@@ -765,7 +765,7 @@ Public Class CCenik
         Dim nCounter As Integer = 0
 
         strLine = osr.ReadLine
-        If ":WORKS:".Equals(strLine) Then
+        If CSTRING_WORKS.Equals(strLine) Then
             With m_pCWorks
                 For nCounter = 1 To .Count
                     strLine = osr.ReadLine
@@ -778,7 +778,7 @@ Public Class CCenik
             ' With one work line too many in the file, that extra line is read here instead of the
             ' marker and the load returns False.
             strLine = osr.ReadLine
-            If ":VOLTAS:".Equals(strLine) Then
+            If CSTRING_VOLTAS.Equals(strLine) Then
                 With m_pCVoltas
                     For nCounter = 1 To .Count
                         strLine = osr.ReadLine
@@ -788,7 +788,7 @@ Public Class CCenik
 
                 strLine = osr.ReadLine
                 ' The same applies to an extra fee line: it lands here and the result is False.
-                LoadFromStream = ":END:".Equals(strLine)
+                LoadFromStream = CSTRING_END.Equals(strLine)
                 Exit Function
             End If
         End If
@@ -821,7 +821,7 @@ Public Class CCenik
         Dim strPath As String = CSTRING_APP_DATA_PATH & "\default.rzc"
 
         If LoadFromFile(strPath) = False Then
-            DevComponents.DotNetBar.MessageBoxEx.Show("<div><b>Chyba čtení ze souboru !</b></div><div>Bude vytvořen soubor nový s implicitním nastavením .</div>", "Chybička se vloudila...", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            DevComponents.DotNetBar.MessageBoxEx.Show(CERROR_FILE_READ & CREVIZE_FILE_DEFAULT_CREATED_INFO, CERROR_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Information)
             If IO.Directory.Exists(CSTRING_APP_DATA_PATH) Then
             Else
                 IO.Directory.CreateDirectory(CSTRING_APP_DATA_PATH)
@@ -832,7 +832,7 @@ Public Class CCenik
             pCreateDefaultVoltas()
             Me.WriteToFile(strPath)
         End If
-        m_pName = "výchozí"
+        m_pName = CSTRING_CENIK_NAME_DEFAULT
         LoadFromDefaultFile = True
     End Function
     ''' <summary>
@@ -865,7 +865,7 @@ Public Class CCenik
             Try
                 Return m_pCWorks
             Catch ex As Exception
-                MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Chybička se vloudila...")
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, CERROR_TITLE)
                 Return Nothing
             End Try
         End Get
@@ -880,7 +880,7 @@ Public Class CCenik
             Try
                 Return m_pCWorks(nIndex)
             Catch ex As Exception
-                MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Chybička se vloudila...")
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, CERROR_TITLE)
                 Return Nothing
             End Try
         End Get
@@ -893,7 +893,7 @@ Public Class CCenik
             Try
                 Return m_pCWorks(Key)
             Catch ex As Exception
-                MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Chybička se vloudila...")
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, CERROR_TITLE)
                 Return Nothing
             End Try
         End Get
@@ -905,7 +905,7 @@ Public Class CCenik
             Try
                 Return m_pCVoltas
             Catch ex As Exception
-                MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Chybička se vloudila...")
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, CERROR_TITLE)
                 Return Nothing
             End Try
         End Get
@@ -918,7 +918,7 @@ Public Class CCenik
             Try
                 Return m_pCVoltas(nIndex)
             Catch ex As Exception
-                MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Chybička se vloudila...")
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, CERROR_TITLE)
                 Return Nothing
             End Try
         End Get
@@ -928,7 +928,7 @@ Public Class CCenik
             Try
                 Return m_pCVoltas(Key)
             Catch ex As Exception
-                MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Chybička se vloudila...")
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, CERROR_TITLE)
                 Return Nothing
             End Try
         End Get

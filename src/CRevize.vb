@@ -176,7 +176,7 @@ Public Class CRevize
     ''' False too.
     ''' </summary>
     Private Function pLoadFromStream(ByRef osr As System.IO.StringReader) As Boolean
-        If Not (":START:".Equals(osr.ReadLine) AndAlso ":REVIZE:".Equals(osr.ReadLine)) Then
+        If Not (CSTRING_REVIZE_START.Equals(osr.ReadLine) AndAlso CSTRING_REVIZE.Equals(osr.ReadLine)) Then
             Return False
         Else
             ' Read verbatim; the next WriteToFile replaces it with the file name.
@@ -184,7 +184,7 @@ Public Class CRevize
         End If
 
         'nacteni dodavatele
-        If Not ":DODODAVATEL:".Equals(osr.ReadLine) Then
+        If Not CSTRING_DODAVATEL.Equals(osr.ReadLine) Then
             Return False
         End If
 
@@ -193,7 +193,7 @@ Public Class CRevize
         End If
 
         'nacteni odberatele
-        If Not ":ODBERATEL:".Equals(osr.ReadLine) Then
+        If Not CSTRING_ODBERATEL.Equals(osr.ReadLine) Then
             Return False
         End If
 
@@ -203,7 +203,7 @@ Public Class CRevize
 
 
         'nacteni faktury
-        If Not ":FAKTURA:".Equals(osr.ReadLine) Then
+        If Not CSTRING_FAKTURA.Equals(osr.ReadLine) Then
             Return False
         End If
 
@@ -251,11 +251,11 @@ Public Class CRevize
         Dim strLine As String
         Dim nCycle As Integer = 0
 
-        osw.WriteLine(":START:")
-        osw.WriteLine(":REVIZE:")
+        osw.WriteLine(CSTRING_REVIZE_START)
+        osw.WriteLine(CSTRING_REVIZE)
         osw.WriteLine(m_pName)
 
-        osw.WriteLine(":DODODAVATEL:")
+        osw.WriteLine(CSTRING_DODAVATEL)
         ' Fields are joined with ';' and the loaders require exact counts, so a value containing
         ' ';' makes its line fail to load.
         strLine = m_pDodavatel.Name & ";" & _
@@ -270,7 +270,7 @@ Public Class CRevize
             m_pDodavatel.SymbolSpecial
         osw.WriteLine(strLine)
 
-        osw.WriteLine(":ODBERATEL:")
+        osw.WriteLine(CSTRING_ODBERATEL)
         strLine = m_pOdberatel.Name & ";" & _
         m_pOdberatel.Address & ";" & _
         m_pOdberatel.Phone & ";" & _
@@ -283,7 +283,7 @@ Public Class CRevize
         Format(m_pOdberatel.ObdobiDo, "dd.MM.yyyy")
         osw.WriteLine(strLine)
 
-        osw.WriteLine(":FAKTURA:")
+        osw.WriteLine(CSTRING_FAKTURA)
         strLine = m_pFaktura.Cislo & ";" & _
             m_pFaktura.Smlouva & ";" & _
             m_pFaktura.Objednavka & ";" & _
@@ -297,7 +297,7 @@ Public Class CRevize
             m_pFaktura.Poznamka
         osw.WriteLine(strLine)
 
-        osw.WriteLine(":WORKS:")
+        osw.WriteLine(CSTRING_WORKS)
         Dim nCount As Integer = m_pCenik.Works.Count
         ' The Collection behind Works is 1-based, hence 1 To Count.
         For nCycle = 1 To nCount
@@ -314,7 +314,7 @@ Public Class CRevize
         Next
 
 
-        osw.WriteLine(":VOLTAS:")
+        osw.WriteLine(CSTRING_VOLTAS)
         nCount = m_pCenik.Voltas.Count
         For nCycle = 1 To nCount
             With m_pCenik.Voltas(nCycle)
@@ -328,7 +328,7 @@ Public Class CRevize
         Next
 
         'konec
-        osw.WriteLine(":END:")
+        osw.WriteLine(CSTRING_END)
 
         'zapis do souboru
         Dim strText As String = osw.ToString
@@ -374,7 +374,7 @@ Public Class CRevize
             Return False
         End If
 
-        m_pName = "Beze jména"
+        m_pName = CREVIZE_FILE_NEW_NAME_STRING
         m_pCenik.ResetAllWorks()
         m_pDodavatel.ResetAll()
         m_pOdberatel.ResetAll()

@@ -110,7 +110,7 @@ pkrDownToFileExistsInArchiveOrNot:
                 Me.btnExtract.Enabled = True
                 Me.btnExtractAll.Enabled = True
 
-                Call MsgBoxArchiveInfo("Archiv by úspěšně aktualizován.")
+                Call MsgBoxArchiveInfo(CSTRING_ARCHIVE_UPDATE_INFO)
             End If
         End If
     End Sub
@@ -123,7 +123,7 @@ pkrDownToFileExistsInArchiveOrNot:
         ' archive as they are. In new mode the rows are removed from the grid alone.
         If (Not Me.m_pNewMode) Then
 
-            Dim tmpResult As Windows.Forms.DialogResult = MsgBoxDeleteItem("<div><b>Opravdu chcete soubor(y) z Archivu odstranit ?</b></div>")
+            Dim tmpResult As Windows.Forms.DialogResult = MsgBoxDeleteItem(CSTRING_ARCHIVE_PROMT_ITEM_DELETE)
 
             If (tmpResult = DialogResult.Yes) Then
                 tmpDeleteInFile = True
@@ -174,7 +174,7 @@ pkrDownToNextDataGridViewRowCollectionLoop:
         End If
 
         If (Not Me.m_pNewMode) Then
-            Call MsgBoxArchiveInfo("Archiv by úspěšně aktualizován.")
+            Call MsgBoxArchiveInfo(CSTRING_ARCHIVE_UPDATE_INFO)
         End If
 
         ' Once the grid is empty, the user is asked whether the archive file itself should go too.
@@ -193,7 +193,7 @@ pkrDownToNextDataGridViewRowCollectionLoop:
                 End If
 
                 Me.m_pFileArchive = ""
-                Me.TitleText = "Možnosti archivace"
+                Me.TitleText = CSTRING_ARCHIVE_TITLE_DEFAULT
                 Me.btnNewArchive.Enabled = True
                 Me.btnOpenArchive.Enabled = True
                 Me.btnCloseArchive.Enabled = False
@@ -216,7 +216,7 @@ pkrDownToNextDataGridViewRowCollectionLoop:
         ' save outcome.
         If ((Me.m_pNewMode = True) And (Me.dataView.Rows.Count > 0)) Then
 
-            Dim tmpResult As Windows.Forms.DialogResult = MsgBoxSavedFile("<div><b>Neuložili jste si svou práci !</b></div>")
+            Dim tmpResult As Windows.Forms.DialogResult = MsgBoxSavedFile(CSTRING_FILE_PROMT_SAVED)
 
             If (tmpResult = Windows.Forms.DialogResult.Yes) Then
 
@@ -236,7 +236,7 @@ pkrDownToNextDataGridViewRowCollectionLoop:
         Me.m_pFileArchive = ""
         Me.m_pNewMode = True
 
-        Me.TitleText = "Nový Archiv - [ neuložený]"
+        Me.TitleText = CSTRING_ARCHIVE_NEW
         Me.btnNewArchive.Enabled = False
         Me.btnCloseArchive.Enabled = False
         Me.btnSaveArchive.Enabled = False
@@ -300,7 +300,7 @@ pkrDownToNextDataGridViewRowCollectionLoop:
             Call tmpDirInfo.Delete(True)
         End Try
 
-        Me.TitleText = "Aktivní Archiv - [ " & IO.Path.GetFileNameWithoutExtension(Me.m_pFileArchive) & " ]"
+        Me.TitleText = CSTRING_ARCHIVE_TITLE_ACTIVE & IO.Path.GetFileNameWithoutExtension(Me.m_pFileArchive) & " ]"
         Me.btnNewArchive.Enabled = True
         Me.btnCloseArchive.Enabled = True
         Me.btnDeleteArchive.Enabled = True
@@ -331,7 +331,6 @@ pkrDownToNextDataGridViewRowCollectionLoop:
     Private Sub pCreateNewArchiveFile(sender As Object, e As EventArgs) Handles btnNewArchive.Click
 
         Me.btnAddFile.Enabled = True
-        Me.btnAddFile.Enabled = True
 
         Call CreateNewArchive()
     End Sub
@@ -339,7 +338,7 @@ pkrDownToNextDataGridViewRowCollectionLoop:
     Private Sub pCloseArchiveFile(sender As Object, e As EventArgs) Handles btnCloseArchive.Click
 
         Me.m_pFileArchive = ""
-        Me.TitleText = "Možnosti archivace"
+        Me.TitleText = CSTRING_ARCHIVE_TITLE_DEFAULT
 
         Me.dataView.Rows.Clear()
 
@@ -360,7 +359,7 @@ pkrDownToNextDataGridViewRowCollectionLoop:
 
         If (Me.m_pNewMode = True) And (Me.dataView.Rows.Count > 0) Then
 
-            Dim tmpResult As Windows.Forms.DialogResult = MsgBoxSavedFile("<div><b>Neuložili jste si svou práci !</b></div>")
+            Dim tmpResult As Windows.Forms.DialogResult = MsgBoxSavedFile(CSTRING_FILE_PROMT_SAVED)
 
             If (tmpResult = Windows.Forms.DialogResult.Yes) Then
 
@@ -424,7 +423,7 @@ pkrDownToNextDataGridViewRowCollectionLoop:
                     Me.m_pArchive.Dispose()
                 End Try
 
-                Call MsgBoxArchiveInfo("Archiv by úspěšně vytvořen.")
+                Call MsgBoxArchiveInfo(CSTRING_ARCHIVE_CREATE_INFO)
 
                 Me.btnNewArchive.Enabled = True
                 Me.btnAddFile.Enabled = True
@@ -434,7 +433,7 @@ pkrDownToNextDataGridViewRowCollectionLoop:
                 Me.btnExtract.Enabled = True
                 Me.btnExtractAll.Enabled = True
                 Me.checkDeleteAfter.Enabled = False
-                Me.TitleText = "Aktivní Archiv - [ " & IO.Path.GetFileNameWithoutExtension(Me.m_pFileArchive) & " ]"
+                Me.TitleText = CSTRING_ARCHIVE_TITLE_ACTIVE & IO.Path.GetFileNameWithoutExtension(Me.m_pFileArchive) & " ]"
 
                 ' Cleared last, so later adds and removals update the saved file directly.
                 Me.m_pNewMode = False
@@ -498,7 +497,7 @@ pkrDownToNextDataGridViewRowCollectionLoop:
 
     Private Sub pDeleteArchiveFile(sender As Object, e As EventArgs) Handles btnDeleteArchive.Click
 
-        Dim tmpResult As Windows.Forms.DialogResult = MsgBoxDeleteValue("<div><b>Opravdu chcete soubor Archivu odstranit ?</b></div>")
+        Dim tmpResult As Windows.Forms.DialogResult = MsgBoxDeleteValue(CSTRING_ARCHIVE_PROMT_FILE_DELETE)
 
         ' m_pOpenForDelete is cleared only when deletion is confirmed.
         If (tmpResult = DialogResult.Yes) Then

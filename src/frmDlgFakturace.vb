@@ -46,18 +46,18 @@ Partial Public Class frmDlgFakturace
     ''' </summary>
     Private Function pValidateDodavatel()
         If String.IsNullOrEmpty(txtDName.Text) Then
-            MsgBoxErrEntryValue("<div><b>Chybí jméno dodavatele !</b></div><div>Zadaná hodnota je povinná a nesmí být prázdná.</div>")
+            MsgBoxErrEntryValue(CERROR_DODAVATEL_NAME & CERROR_VALUE_BLANK)
             txtDName.Focus() : Return False
         End If
         If String.IsNullOrEmpty(txtDAddress.Text) Then
-            MsgBoxErrEntryValue("<div><b>Chybí sídlo dodavatele !</b></div><div>Zadaná hodnota je povinná a nesmí být prázdná.</div>")
+            MsgBoxErrEntryValue(CERROR_DODAVATEL_COMPANY & CERROR_VALUE_BLANK)
             txtDAddress.Focus() : Return False
         End If
         ' E-mail is optional. When given, it only has to contain both "@" and "." somewhere, so
         ' "a.b@c" passes.
         If Not String.IsNullOrEmpty(txtDMail.Text) Then
             If Not txtDMail.Text.Contains("@") Or Not txtDMail.Text.Contains(".") Then
-                MsgBoxErrEntryValue("<div><b>Chybné zadání e-mailové adresy !</b></div><div>Hodnota musí obsahovat platný formát.</div>")
+                MsgBoxErrEntryValue(CERROR_MAIL & CERROR_VALUE_FORMAT)
                 txtDMail.Focus() : Return False
             End If
         End If
@@ -133,35 +133,35 @@ Partial Public Class frmDlgFakturace
         Dim OD As String = String.Format(dtpOOD.Text, "dd.MM.yyyy")
         Dim [DO] As String = String.Format(dtpODO.Text, "dd.MM.yyyy")
         If String.IsNullOrEmpty(txtOName.Text) Then
-            MsgBoxErrEntryValue("<div><b>Chybí jméno odběratele !</b></div><div>Zadaná hodnota je povinná a nesmí být prázdná.</div>")
+            MsgBoxErrEntryValue(CERROR_ODBERATEL_NAME & CERROR_VALUE_BLANK)
             txtOName.Focus() : Return False
         End If
         If String.IsNullOrEmpty(txtOAddress.Text) Then
-            MsgBoxErrEntryValue("<div><b>Chybné sídlo odběratele !</b></div><div>Zadaná hodnota je povinná a nesmí být prázdná.</div>")
+            MsgBoxErrEntryValue(CERROR_ODBERATEL_COMPANY & CERROR_VALUE_BLANK)
             txtOAddress.Focus() : Return False
         End If
         If Not String.IsNullOrEmpty(txtOMail.Text) Then
             If Not txtOMail.Text.Contains("@") Or Not txtOMail.Text.Contains(".") Then
-                MsgBoxErrEntryValue("<div><b>Chybné zadání e-mailové adresy !</b></div><div>Hodnota musí obsahovat platný formát.</div>")
+                MsgBoxErrEntryValue(CERROR_MAIL & CERROR_VALUE_FORMAT)
                 txtOMail.Focus() : Return False
             End If
         End If
         If String.IsNullOrEmpty(txtOObjekt.Text) Then
-            MsgBoxErrEntryValue("<div><b>Chybné určení objektu !</b></div><div>Zadaná hodnota je povinná a nesmí být prázdná.</div>")
+            MsgBoxErrEntryValue(CERROR_ODBERATEL_OBJECT & CERROR_VALUE_BLANK)
             txtOObjekt.Focus() : Return False
         End If
         If String.IsNullOrEmpty(OD) Or Not IsDate(OD) Then
-            MsgBoxErrEntryValue("<div><b>Chybné zadání počátečního data !</b></div><div>Zadaná hodnota je povinná a nesmí být prázdná.</div><div>Hodnota musí obsahovat platný formát.</div>")
+            MsgBoxErrEntryValue(CERROR_ODBERATEL_DATE_OD & CERROR_VALUE_BLANK & CERROR_VALUE_FORMAT)
             dtpOOD.Focus() : Return False
         End If
         If String.IsNullOrEmpty([DO]) Or Not IsDate([DO]) Then
-            MsgBoxErrEntryValue("<div><b>Chybné zadání konečného data !</b></div><div>Zadaná hodnota je povinná a nesmí být prázdná.</div><div>Hodnota musí obsahovat platný formát.</div>")
+            MsgBoxErrEntryValue(CERROR_ODBERATEL_DATE_DO & CERROR_VALUE_BLANK & CERROR_VALUE_FORMAT)
             dtpODO.Focus() : Return False
         End If
         ' CDate is reached only after both IsDate checks passed, so it does not throw here. Equal
         ' start and end dates are allowed because the test is strictly greater-than.
         If CDate(OD) > CDate([DO]) Then
-            MsgBoxErrEntryValue("<div><b>Chybné zadání počátečního data !</b></div><div>Datum počátku nemůže být pozdější,než datum ukončení.</div>")
+            MsgBoxErrEntryValue(CERROR_ODBERATEL_DATE_OD & CERROR_ODBERATEL_DATE_OD_1)
             dtpOOD.Focus() : Return False
         End If
         Return True
@@ -237,51 +237,51 @@ Partial Public Class frmDlgFakturace
         Dim SPLA As String = String.Format(dtpFSplatnost.Text, "dd.MM.yyyy")
         Dim PLNE As String = String.Format(dtpFPlneni.Text, "dd.MM.yyyy")
         If String.IsNullOrEmpty(txtFFaktura.Text) Then
-            MsgBoxErrEntryValue("<div><b>Chybí číslo faktury !</b></div><div>Zadaná hodnota je povinná a nesmí být prázdná.</div>")
+            MsgBoxErrEntryValue(CERROR_FAKTURA_NUMBER & CERROR_VALUE_BLANK)
             txtFFaktura.Focus() : Return False
         End If
         If String.IsNullOrEmpty(txtFSmlouva.Text) Then
-            MsgBoxErrEntryValue("<div><b>Chybí číslo slmouvy !</b></div><div>Zadaná hodnota je povinná a nesmí být prázdná.</div>")
+            MsgBoxErrEntryValue(CERROR_FAKTURA_SMLOUVA & CERROR_VALUE_BLANK)
             txtFSmlouva.Focus() : Return False
         End If
         If String.IsNullOrEmpty(txtFObjednavka.Text) Then
-            MsgBoxErrEntryValue("<div><b>Chybí číslo objednávky !</b></div><div>Zadaná hodnota je povinná a nesmí být prázdná.</div>")
+            MsgBoxErrEntryValue(CERROR_FAKTURA_OBJEDNAVKA & CERROR_VALUE_BLANK)
             txtFObjednavka.Focus() : Return False
         End If
         If String.IsNullOrEmpty(VYS) Or Not IsDate(VYS) Then
-            MsgBoxErrEntryValue("<div><b>Chybné zadání data vystavení !</b></div><div>Zadaná hodnota je povinná a nesmí být prázdná.</div><div>Hodnota musí obsahovat platný formát.</div>")
+            MsgBoxErrEntryValue(CERROR_FAKTURA_DATE_VYSTAVENI & CERROR_VALUE_BLANK & CERROR_VALUE_FORMAT)
             dtpFVystaveni.Focus() : Return False
         End If
         If String.IsNullOrEmpty(SPLA) Or Not IsDate(SPLA) Then
-            MsgBoxErrEntryValue("<div><b>Chybné zadání data splatnosti !</b></div><div>Zadaná hodnota je povinná a nesmí být prázdná.</div><div>Hodnota musí obsahovat platný formát.</div>")
+            MsgBoxErrEntryValue(CERROR_FAKTURA_DATE_SPLATNOST & CERROR_VALUE_BLANK & CERROR_VALUE_FORMAT)
             dtpFSplatnost.Focus() : Return False
         End If
         If String.IsNullOrEmpty(PLNE) Or Not IsDate(PLNE) Then
-            MsgBoxErrEntryValue("<div><b>Chybné zadání data zdanitelného plnění !</b></div><div>Zadaná hodnota je povinná a nesmí být prázdná.</div><div>Hodnota musí obsahovat platný formát.</div>")
+            MsgBoxErrEntryValue(CERROR_FAKTURA_DATE_PLNENI & CERROR_VALUE_BLANK & CERROR_VALUE_FORMAT)
             dtpFPlneni.Focus() : Return False
         End If
         ' Index 0 counts as "no payment method chosen" and is rejected, so the first list entry
         ' can never be saved as the payment method.
         If cbFUhrada.SelectedIndex = 0 Then
-            MsgBoxErrEntryValue("<div><b>Chybné zadání způsobu úhrady !</b></div><div>Hodnota musí obsahovat platný formát.</div>")
+            MsgBoxErrEntryValue(CERROR_FAKTURA_URADA & CERROR_VALUE_FORMAT)
             cbFUhrada.Focus() : Return False
         End If
         ' The three comparisons enforce issue ≤ due ≤ supply, with equal dates allowed. They run
         ' only after all three dates passed IsDate.
         If CDate(VYS) > CDate(SPLA) Then
-            MsgBoxErrEntryValue("<div><b>Chybné zadání data vystavení !</b></div><div>Datum vystavení nemůže být pozdější,než datum splatnosti.</div>")
+            MsgBoxErrEntryValue(CERROR_FAKTURA_DATE_VYSTAVENI & CERROR_FAKTURA_DATE_VYSTAVENI_1)
             dtpFVystaveni.Focus() : Return False
         End If
         ' Once the previous check has passed, this fails only when the due-date check below would
         ' fail too. It runs first, so its message about the issue date is the one the user sees.
         If CDate(VYS) > CDate(PLNE) Then
-            MsgBoxErrEntryValue("<div><b>Chybné zadání data vystavení !</b></div><div>Datum vystavení nemůže být pozdější,než datum plnění.</div>")
+            MsgBoxErrEntryValue(CERROR_FAKTURA_DATE_VYSTAVENI & CERROR_FAKTURA_DATE_VYSTAVENI_2)
             dtpFVystaveni.Focus() : Return False
         End If
         ' Example: issued 10.05., due 20.05., supply 15.05. passes both checks above and fails
         ' here, because 20.05. > 15.05.
         If CDate(SPLA) > CDate(PLNE) Then
-            MsgBoxErrEntryValue("<div><b>Chybné zadání data splatnosti !</b></div><div>Datum splatnosti nemůže být pozdější,než datum plnění.</div>")
+            MsgBoxErrEntryValue(CERROR_FAKTURA_DATE_SPLATNOST & CERROR_FAKTURA_DATE_SPLATNOST_1)
             dtpFSplatnost.Focus() : Return False
         End If
         Return True

@@ -43,11 +43,9 @@ Partial Public Class frmMain
         Dim pGrid As DataGridViewX = TryCast(sender, DataGridViewX)
         If IsNothing(pGrid) Then Exit Sub
 
-        Dim pE As DataGridViewCellEventArgs = e
-
         ' A click anywhere in a row leaves column 3 of that row as the current cell.
-        If pE.ColumnIndex <> 3 Then
-            pGrid.CurrentCell = pGrid.Item(3, pE.RowIndex)
+        If e.ColumnIndex <> 3 Then
+            pGrid.CurrentCell = pGrid.Item(3, e.RowIndex)
         End If
     End Sub
     '---------------------------------
@@ -273,7 +271,7 @@ Partial Public Class frmMain
                 pLoadDataToRows(True)
                 m_pEnableCalculateWorks = True
                 pCalculateAllWorks()
-                Dim pDlgRes As DialogResult = DevComponents.DotNetBar.MessageBoxEx.Show("<div><b>V ceníku byly provedeny změny.</b></div><div>Chcete je uložit jako nové výchozí hodnoty ?</div>", "Nenápadná otázka...", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
+                Dim pDlgRes As DialogResult = DevComponents.DotNetBar.MessageBoxEx.Show(CSTRING_CENIK_SAVE_CHANGES_QUESTION & CSTRING_CENIK_SAVE_CHANGES_QUESTION_1, CSTRING_FILE_PROMT_TITLE_SAVED, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
 
                 If pDlgRes = Windows.Forms.DialogResult.Yes Then
                     m_pRevize.Cenik.WriteToFile(CSTRING_APP_DATA_PATH & "\default.rzc")
@@ -282,7 +280,7 @@ Partial Public Class frmMain
                 Else
                     ' "neuložený" is the name pSaveCenikFile requires before it offers a save
                     ' dialog. pDeleteCenikFile treats it as a plain return to the default list.
-                    m_pRevize.Cenik.Name = "neuložený"
+                    m_pRevize.Cenik.Name = CSTRING_FILE_NO_SAVED
                     ribbonMain.TitleText = CSTRING_APP_TITLE & " - [ " & m_pRevize.Cenik.Name & " ]"
                 End If
             End If
@@ -306,24 +304,24 @@ Partial Public Class frmMain
         ' Clearing the file name and naming the list "výchozí" stops pDeleteCenikFile from
         ' deleting any file while the default list is loaded.
         m_pCenikFileName = ""
-        m_pRevize.Cenik.Name = "výchozí"
+        m_pRevize.Cenik.Name = CSTRING_CENIK_NAME_DEFAULT
         ribbonMain.TitleText = CSTRING_APP_TITLE & " - [ " & m_pRevize.Cenik.Name & " ]"
 
         Call ribbonMain.Refresh()
     End Sub
     '--------------------------------------------------------------------------------------------------------
     Private Sub pDeleteCenikFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCenikDelete.Click
-        If m_pRevize.Cenik.Name.Equals("výchozí") Then
-            DevComponents.DotNetBar.MessageBoxEx.Show("<div><b>Operaci bohužel nelze provést.</b></div><div>Výchozí ceník prostě smazat nelze.</div>", "Chybička se vloudila...", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        If m_pRevize.Cenik.Name.Equals(CSTRING_CENIK_NAME_DEFAULT) Then
+            DevComponents.DotNetBar.MessageBoxEx.Show(CERROR_CENIK_DELETE_DEFAULT_1 & CERROR_CENIK_DELETE_DEFAULT_2, CERROR_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
 
-        If m_pRevize.Cenik.Name.Equals("neuložený") Then
+        If m_pRevize.Cenik.Name.Equals(CSTRING_FILE_NO_SAVED) Then
             Call pReLoadDefaultCenik(sender, e)
         Else
             ' A list stored with a report is not the file last opened, so nothing is deleted.
-            If Not String.IsNullOrEmpty(m_pCenikFileName) And Not m_pRevize.Cenik.Name.Equals("uložený s revizí") Then
-                Select Case MsgBoxDeleteValue("<div>Opravdu chcete soubor smazat ?</div>")
+            If Not String.IsNullOrEmpty(m_pCenikFileName) And Not m_pRevize.Cenik.Name.Equals(CSTRING_CENIK_NAME_FROM_REVIZE) Then
+                Select Case MsgBoxDeleteValue(CSTRING_FILE_PROMT_DELETE)
                     ' Any answer other than No goes ahead with the delete.
                     Case Is <> Windows.Forms.DialogResult.No
                         If System.IO.File.Exists(m_pCenikFileName) Then
@@ -340,7 +338,7 @@ Partial Public Class frmMain
         Dim pFileName As String
 
         ' Only an unsaved list is written. For any other name this button does nothing.
-        If m_pRevize.Cenik.Name.Equals("neuložený") Then
+        If m_pRevize.Cenik.Name.Equals(CSTRING_FILE_NO_SAVED) Then
             pDlgRes = ShowSaveFileDialog(dlgSaveFile, Me, "Soubory Ceníků|*.rzc", "rzc", 1)
 
             If pDlgRes = Windows.Forms.DialogResult.OK Then
@@ -349,7 +347,7 @@ Partial Public Class frmMain
                 ' These names are states of Cenik.Name, so a file saved under one of them would be
                 ' read as that state. The comparison ignores letter case, as the open does for default.
                 If pFileName.ToUpper.Equals("NEULOŽENÝ") Or pFileName.ToUpper.Equals("VÝCHOZÍ") Or pFileName.ToUpper.Equals("DEFAULT") Then
-                    MsgBoxErrEntryValue("<div><b>Název souboru není platný !</b></div><div>Nesmí být totožný se jmény</div><div>'Default','Výchozí' nebo 'Neuložený'.</div>")
+                    MsgBoxErrEntryValue(CERROR_FILE_NAME & CERROR_CENIK_FILE_NAME_1 & CERROR_CENIK_FILE_NAME_2)
                     Exit Sub
                 Else
                     m_pRevize.Cenik.WriteToFile(dlgSaveFile.FileName)
@@ -385,12 +383,12 @@ Partial Public Class frmMain
                 ' A file named default, in any letter case, is shown as the default list. Its path
                 ' is dropped so it cannot be deleted from here.
                 If m_pRevize.Cenik.Name.ToUpper.Equals("DEFAULT") Then
-                    m_pRevize.Cenik.Name = "výchozí"
+                    m_pRevize.Cenik.Name = CSTRING_CENIK_NAME_DEFAULT
                     m_pCenikFileName = ""
                 End If
 
                 'jeslti probiha uprava revize, prepocitam ceny jen podle ceniku
-                If m_pRevize.IsChanged Or (Not m_pRevize.Name = "Beze jména") Then
+                If m_pRevize.IsChanged Or (Not m_pRevize.Name = CREVIZE_FILE_NEW_NAME_STRING) Then
                     m_pEnableCalculateWorks = False
                     pLoadDataToRows(False)
                     m_pEnableCalculateWorks = True
@@ -446,7 +444,7 @@ Partial Public Class frmMain
         If dlgOpenFile.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             If m_pRevize.LoadFromFile(dlgOpenFile.FileName) Then
                 m_pRevizeFileName = dlgOpenFile.FileName
-                tabItemRevize.Text = "Revizní zpráva - " & m_pRevize.Name
+                tabItemRevize.Text = CSTRING_REVIZE_TAB_NAME & m_pRevize.Name
 
                 'nactu data do bunek
                 m_pEnableCalculateWorks = False
@@ -458,7 +456,7 @@ Partial Public Class frmMain
                 ' This is reset after the recalculation, so a freshly opened report counts as
                 ' unchanged. The price list in use is the one stored with the report.
                 m_pRevize.IsChanged = False
-                m_pRevize.Cenik.Name = "uložený s revizí"
+                m_pRevize.Cenik.Name = CSTRING_CENIK_NAME_FROM_REVIZE
                 ribbonMain.TitleText = CSTRING_APP_TITLE & " - [ " & m_pRevize.Cenik.Name & " ]"
                 pUpdateUI(sender, e)
 
@@ -474,22 +472,22 @@ Partial Public Class frmMain
         If m_pIsAppFull Then
             ' "Beze jména" marks a report that was never saved, so the user must pick a file.
             ' Otherwise the report is written to the path it was opened or last saved under.
-            If m_pRevize.Name.Equals("Beze jména") Then
+            If m_pRevize.Name.Equals(CREVIZE_FILE_NEW_NAME_STRING) Then
                 pDlgRes = ShowSaveFileDialog(dlgSaveFile, Me, "soubory revizních zpráv|*.rzf", "rzf", 1)
 
                 If pDlgRes = Windows.Forms.DialogResult.OK Then
                     pFileName = System.IO.Path.GetFileNameWithoutExtension(dlgSaveFile.FileName)
 
                     ' The reserved name is compared ignoring letter case.
-                    If pFileName.ToUpper.Equals("Beze jména".ToUpper) Then
-                        MsgBoxErrEntryValue("<div><b>Název souboru není platný !</b></div><div>Nesmí být totožný se jménem 'Beze jména'.</div>")
+                    If pFileName.ToUpper.Equals(CREVIZE_FILE_NEW_NAME_STRING.ToUpper) Then
+                        MsgBoxErrEntryValue(CERROR_FILE_NAME & CERROR_REVIZE_FILE_NAME_1)
                         Exit Sub
                     Else
                         m_pRevizeFileName = dlgSaveFile.FileName
                         m_pRevize.WriteToFile(m_pRevizeFileName)
 
                         m_pRevize.Name = pFileName
-                        tabItemRevize.Text = "Revizní zpráva - " & m_pRevize.Name
+                        tabItemRevize.Text = CSTRING_REVIZE_TAB_NAME & m_pRevize.Name
                         m_pRevize.IsChanged = False
                     End If
 
@@ -520,8 +518,8 @@ Partial Public Class frmMain
                 pFileName = System.IO.Path.GetFileNameWithoutExtension(dlgSaveFile.FileName)
                 ' A reserved name gets the save dialog again until another name is picked. Cancelling
                 ' that dialog saves nothing.
-                Do While pFileName.Equals("Beze jména")
-                    MsgBoxErrEntryValue("<div><b>Název souboru není platný !</b></div>" & vbCrLf & "<div>Nesmí být totožný se jménem 'Beze jména'.</div>")
+                Do While pFileName.Equals(CREVIZE_FILE_NEW_NAME_STRING)
+                    MsgBoxErrEntryValue(CERROR_FILE_NAME & vbCrLf & CERROR_REVIZE_FILE_NAME_1)
                     pDlgRes = ShowSaveFileDialog(dlgSaveFile, Me, "soubory revizních zpráv|*.rzf", "rzf", 1)
                     If pDlgRes <> Windows.Forms.DialogResult.OK Then Exit Sub
                     pFileName = System.IO.Path.GetFileNameWithoutExtension(dlgSaveFile.FileName)
@@ -531,7 +529,7 @@ Partial Public Class frmMain
                 m_pRevize.WriteToFile(m_pRevizeFileName)
 
                 m_pRevize.Name = pFileName
-                tabItemRevize.Text = "Revizní zpráva - " & m_pRevize.Name
+                tabItemRevize.Text = CSTRING_REVIZE_TAB_NAME & m_pRevize.Name
                 m_pRevize.IsChanged = False
             End If
 

@@ -42,7 +42,7 @@ Partial Public Class frmMain
 
         ' white-space:nowrap keeps every cell on one line. With table-layout:fixed and widths in
         ' pt, any text longer than its column is not wrapped.
-        stream.WriteLine("<body class='BodyCenter' style='background-color:white;color:black;font-size:10pt;font-style:normal;vertical-align:middle;white-space:nowrap;'>")
+        stream.WriteLine(CSTRING_HTML_BODY)
 
         'Nadpis
         stream.WriteLine("<div align=" & Chr(34) & "center" & Chr(34) & " style = 'font-weight:bold;'>Fakturační podklad k úkonům provedeným při revizi elektrických zařízení a hromosvodu</div><br>")
@@ -295,7 +295,7 @@ Partial Public Class frmMain
                          "<tr style='height:13.84pt;'><td></td><td class='tdLeft'>Práci provedl a účtuje</td><td></td><td></td><td class='tdCenter'>Odběratel</td></tr></table>")
 
         ' Closes the document opened by the header.
-        stream.WriteLine("</body></html>")
+        stream.WriteLine(CSTRING_HTML_BOTTOM)
 
         ' Assigning DocumentText makes the WebBrowser navigate to the string, and the page loads
         ' asynchronously. ToString has already returned its own string, so closing the writer
@@ -382,7 +382,7 @@ Partial Public Class frmMain
                          ".tdRight {padding-right:5px;text-align:right;} " & _
                          "--></style></head>")
 
-        stream.WriteLine("<body class='BodyCenter' style='background-color:white;color:black;font-size:10pt;font-style:normal;vertical-align:middle;white-space:nowrap;'>")
+        stream.WriteLine(CSTRING_HTML_BODY)
 
         ' The invoice table has five columns: 178.39 + 2 × 177.59 + 157.87 + 19.73 = 711.17pt,
         ' which is the table width. Every colspan = '5' row below spans all of them.
@@ -493,7 +493,7 @@ Partial Public Class frmMain
 
         ' This is the invoice's description sentence. Object and period come from Odberatel, just
         ' as on the billing statement, so both documents name the same period.
-        Dim pText As String = "Fakturujeme vám za elektrorevizi objektu " + m_pRevize.Odberatel.Objekt + " v oddobí od " & m_pRevize.Odberatel.ObdobiOd.ToString("dd.MM.yyyy") + " do " + m_pRevize.Odberatel.ObdobiDo.ToString("dd.MM.yyyy")
+        Dim pText As String = CSTRING_FAKTURA_BASE + m_pRevize.Odberatel.Objekt + CSTRING_FAKTURA_BASE_1 & m_pRevize.Odberatel.ObdobiOd.ToString("dd.MM.yyyy") + CSTRING_FAKTURA_BASE_2 + m_pRevize.Odberatel.ObdobiDo.ToString("dd.MM.yyyy")
 
         ' Works items 91 to 100 inclusive are checked. The first relevant one appends the
         ' auxiliary-work phrase, and Exit For keeps it from being added more than once.

@@ -244,7 +244,7 @@ Partial Public Class frmMain
 
         If Not pKey Is Nothing Then
             Try
-                sTheme = pKey.GetValue("Theme", "").ToString
+                sTheme = pKey.GetValue(CSTRING_REGISTRY_THEME_VALUE, "").ToString
 
                 ' load theme setting
                 If sTheme <> "" AndAlso Not sTheme Is Nothing Then
@@ -270,13 +270,13 @@ Partial Public Class frmMain
 
     Private Sub pCreateRevizeDefaultBlank()
         ' An existing report object is reused; a new one is created only on first use.
-        If IsNothing(m_pRevize) Then m_pRevize = New CRevize("Beze jména")
+        If IsNothing(m_pRevize) Then m_pRevize = New CRevize(CREVIZE_FILE_NEW_NAME_STRING)
         m_pRevizeFileName = m_pRevize.Name
 
         m_pRevize.CreateDefaultBlank()
         Call pLoadDataToRows(True)
 
-        tabItemRevize.Text = "Revizní zpráva - " & m_pRevize.Name
+        tabItemRevize.Text = CSTRING_REVIZE_TAB_NAME & m_pRevize.Name
         ribbonMain.TitleText = CSTRING_APP_TITLE & " - [ " & m_pRevize.Cenik.Name & " ]"
 
         ' Calculation is switched on only after the rows are loaded and the title is set.

@@ -37,7 +37,7 @@ Partial Public Class frmMain
         Dim pData As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\GALVAVIO s.r.o.\Revizní ceník 2016")
         Try
             ' The theme is saved on every close, so the next start can restore the last style.
-            pData.SetValue("Theme", styleManager.ManagerStyle)
+            pData.SetValue(CSTRING_REGISTRY_THEME_VALUE, styleManager.ManagerStyle)
         Finally
             'Vyvoláním pData.close logicky deklarované klíče uvolní cpu a ostatní zdroje
             pData.Close()

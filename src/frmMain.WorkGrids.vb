@@ -12,14 +12,14 @@ Partial Public Class frmMain
         If oSenderBtn IsNot Nothing Then
             ' "Beze jména" marks a report that has never been saved to a file. Deleting it only
             ' clears the data, and any other button offers to save it first.
-            If m_pRevize.Name.Equals("Beze jména") Then
+            If m_pRevize.Name.Equals(CREVIZE_FILE_NEW_NAME_STRING) Then
                 If m_pRevize.IsChanged Then
                     If oSenderBtn Is btnRevizeDelete Or oSenderBtn Is btnAppRevizeDelete Then
-                        If SharedMain.MsgBoxDeleteValue("<div><b>Opravdu chcete všechno smazat ?</b></div>") = DialogResult.No Then
+                        If SharedMain.MsgBoxDeleteValue(CREVIZE_FILE_PROMT_CLEAR) = DialogResult.No Then
                             Exit Sub
                         End If
                     Else
-                        If SharedMain.MsgBoxSavedFile("<div><b>Neuložili jste si svou práci !</b></div>") = DialogResult.Yes Then
+                        If SharedMain.MsgBoxSavedFile(CSTRING_FILE_PROMT_SAVED) = DialogResult.Yes Then
                             pSaveRevizeFile(sender, e)
                             ' After a save the report takes its name from the file chosen.
                             m_pRevize.Name = IO.Path.GetFileNameWithoutExtension(m_pRevizeFileName)
@@ -28,7 +28,7 @@ Partial Public Class frmMain
                 End If
             Else
                 If oSenderBtn Is btnRevizeDelete Or oSenderBtn Is btnAppRevizeDelete Then
-                    If SharedMain.MsgBoxDeleteValue("<div>Opravdu chcete soubor smazat ?</div>") = DialogResult.No Then
+                    If SharedMain.MsgBoxDeleteValue(CSTRING_FILE_PROMT_DELETE) = DialogResult.No Then
                         Exit Sub
                     End If
                     ' For a report that has a file, delete removes that file from disk. The other
@@ -38,13 +38,13 @@ Partial Public Class frmMain
                     End If
                 Else
                     If m_pRevize.IsChanged Then
-                        If SharedMain.MsgBoxSavedFile("<div><b>Neuložili jste si svou práci !</b></div>") = DialogResult.Yes Then
+                        If SharedMain.MsgBoxSavedFile(CSTRING_FILE_PROMT_SAVED) = DialogResult.Yes Then
                             m_pRevize.WriteToFile(m_pRevizeFileName)
                         End If
                     End If
                 End If
                 '.. reset file name 
-                m_pRevize.Name = "Beze jména"
+                m_pRevize.Name = CREVIZE_FILE_NEW_NAME_STRING
                 m_pRevizeFileName = ""
             End If
             '.. clear  GUI  ?? 
@@ -52,7 +52,7 @@ Partial Public Class frmMain
             ' Without a price list file the built-in one is kept and named "výchozí"; otherwise
             ' the list is reloaded from its file before the values are reset.
             If String.IsNullOrEmpty(m_pCenikFileName) Then
-                m_pRevize.Cenik.Name = "výchozí"
+                m_pRevize.Cenik.Name = CSTRING_CENIK_NAME_DEFAULT
             Else
                 m_pRevize.Cenik.LoadFromFile(m_pCenikFileName)
                 m_pRevize.Cenik.Name = IO.Path.GetFileNameWithoutExtension(m_pCenikFileName)
@@ -62,7 +62,7 @@ Partial Public Class frmMain
             '.. page-1 works 
             pLoadDataToRows()
 
-            tabItemRevize.Text = "Revizní zpráva - " + m_pRevize.Name
+            tabItemRevize.Text = CSTRING_REVIZE_TAB_NAME + m_pRevize.Name
             ribbonMain.TitleText = SharedMain.CSTRING_APP_TITLE + " - [ " + m_pRevize.Cenik.Name + " ]"
             m_pEnableCalculateWorks = True
             pCalculateAllWorks()
