@@ -15,45 +15,23 @@ Partial Public Class frmMain
     Private Function pWriteHTMLFileRevize() As Boolean
         'Header
         Dim stream As IO.StringWriter = New IO.StringWriter
-        ' The doctype and the windows-1250 charset meta are repeated word for word in
-        ' pWriteHTMLFileFactura. Change both together so the two documents render the same way.
-        stream.WriteLine("<!DOCTYPE HTML PUBLIC " & Chr(34) & "-//W3C//DTD HTML 4.01//EN" & Chr(34) & _
-                  " " & Chr(34) & "http://www.w3.org/TR/html4/strict.dtd" & Chr(34) & ">" & _
-                  "<html>" & _
-                  "<head>" & _
-                  "<meta http-equiv=Content-Type content=" & Chr(34) & "text/html; charset=windows-1250" & Chr(34) & ">" & _
-                  "<meta http-equiv=" & Chr(34) & "Content-Style-Type" & Chr(34) & " content=" & Chr(34) & "text/css" & Chr(34) & ">" & _
-                  "<title>")
+        ' The doctype and the windows-1250 charset meta come from the same constant as in
+        ' pWriteHTMLFileFactura, so the two documents render the same way.
+        stream.WriteLine(CSTRING_HTML_TOP)
         ' Nothing is written between the two WriteLine calls, so the page title is empty. The tr*
-        ' classes are bold heading cells and the td* classes are plain value cells. The same
-        ' stylesheet is copied into the invoice, so keep the two in step.
-        stream.WriteLine("</title>" & _
-                  "<style type = 'text/css'><!--" & _
-                  ".BodyCenter {font-family:'Segoe UI';font-weight:normal;text-align:left;}" & _
-                  ".tdQuote {padding-left:5px;vertical-align:top;}" & _
-                  ".trLeft {padding-left:5px;font-weight:bold;} " & _
-                  ".trCenter {font-weight:bold;text-align:center;}" & _
-                  ".trRight {padding-right:5px;font-weight:bold;text-align:right;} " & _
-                  ".trIndent {padding-left:79px;font-weight:bold;}" & _
-                  ".tdLeft {padding-left:5px;} " & _
-                  ".tdCenter {text-align:center;} " & _
-                  ".tdRight {padding-right:5px;text-align:right;} " & _
-                  "--></style></head>")
+        ' classes are bold heading cells and the td* classes are plain value cells. The invoice
+        ' writes the same stylesheet.
+        stream.WriteLine(CSTRING_HTML_CSS)
 
         ' white-space:nowrap keeps every cell on one line. With table-layout:fixed and widths in
         ' pt, any text longer than its column is not wrapped.
         stream.WriteLine(CSTRING_HTML_BODY)
 
         'Nadpis
-        stream.WriteLine("<div align=" & Chr(34) & "center" & Chr(34) & " style = 'font-weight:bold;'>Fakturační podklad k úkonům provedeným při revizi elektrických zařízení a hromosvodu</div><br>")
+        stream.WriteLine(CSTRING_HTML_HEARDER)
 
         'Přehled odběratele
-        stream.WriteLine("<table class='faktura' align=" & Chr(34) & "center" & Chr(34) & _
-                         " cellpadding='0' cellspacing='0' style='width:655.18pt; table-layout:fixed;'>" & _
-                         "<col class='trLeft' style ='width:55.26pt;'>" & _
-                         "<col class='tdLeft' style ='width:272.33pt;'>" & _
-                         "<col class='trLeft' span='2' style ='width:55.26pt;'>" & _
-                         "<col class='tdLeft' style ='width:217.07pt;'>")
+        stream.WriteLine(CSTRING_HTML_TABLE_FAKTURA)
         ' The customer table has five columns: 55.26 + 272.33 + 2 × 55.26 + 217.07 = 655.18pt,
         ' which is the table width. The colspan values below (4, 2) assume this column count.
         ' Dates use dd.MM.yyyy, so day and month always take two digits.
@@ -90,20 +68,7 @@ Partial Public Class frmMain
                          "</table><br>")
 
         'Provedené práce 107001 - 107009 - Revize - Ceník
-        stream.WriteLine("<table align=" & Chr(34) & "center" & Chr(34) & " border='1' cellpadding='0' cellspacing='0' style='width:647.25pt; table-layout:fixed; border-collapse:collapse;'>" & _
-                         "<col style ='width:55.26pt;'>" & _
-                         "<col style ='width:315.73pt;'>" & _
-                         "<col span='2' style ='width:55.26pt;'>" & _
-                         "<col style ='width:86.81pt;'>" & _
-                         "<col style ='width:86.81pt;'>" & _
-                         "<tr style='height:13.84pt;'>" & _
-                         "<td class='trCenter'>Položka</td>" & _
-                         "<td class='trLeft'>Popis úkonu</td>" & _
-                         "<td class='trCenter'>Jednotka</td>" & _
-                         "<td class='trCenter'>Množství</td>" & _
-                         "<td class='trCenter'>Cena / jednotka</td>" & _
-                         "<td class='trCenter'>Cena bez DPH</td>" & _
-                         "</tr>")
+        stream.WriteLine(CSTRING_HTML_TABLE_WORKS)
         'Do Rozvaděče
         If pIsGridRelevat(data_1) Then
             ' A section heading spans all six work columns and is written only when pIsGridRelevat
@@ -235,12 +200,7 @@ Partial Public Class frmMain
         stream.WriteLine("</table><br>")
 
         'Ceny celkem a koeff. + Rekapitulace Voltas
-        stream.WriteLine("<table align=" & Chr(34) & "center" & Chr(34) & " cellpadding='0' cellspacing='0' style='width:655.13pt; table-layout:fixed;'>" & _
-                         "<col style ='width:55.26pt;'>" & _
-                         "<col style ='width:315.73pt;'>" & _
-                         "<col span='2' style ='width:55.26pt;'>" & _
-                         "<col span='2' style ='width:86.81pt;'>" & _
-                         "")
+        stream.WriteLine(CSTRING_HTML_TABLE_FOOTER)
 
         ' The totals table uses the work table's column widths: 55.26 + 315.73 + 2 × 55.26 + 2 ×
         ' 86.81 = 655.13pt. That lines the amounts up under "Cena bez DPH". The three report-fee
@@ -362,37 +322,14 @@ Partial Public Class frmMain
     Private Function pWriteHTMLFileFactura() As Boolean
         'Hlavicka
         Dim stream As IO.StringWriter = New IO.StringWriter
-        stream.WriteLine("<!DOCTYPE HTML PUBLIC " & Chr(34) & "-//W3C//DTD HTML 4.01//EN" & Chr(34) & _
-                         " " & Chr(34) & "http://www.w3.org/TR/html4/strict.dtd" & Chr(34) & ">" & _
-                         "<html>" & _
-                         "<head>" & _
-                         "<meta http-equiv=Content-Type content=" & Chr(34) & "text/html; charset=windows-1250" & Chr(34) & ">" & _
-                         "<meta http-equiv=" & Chr(34) & "Content-Style-Type" & Chr(34) & " content=" & Chr(34) & "text/css" & Chr(34) & ">" & _
-                         "<title>")
-        stream.WriteLine("</title>" & _
-                         "<style type = 'text/css'><!--" & _
-                         ".BodyCenter {font-family:'Segoe UI';font-weight:normal;text-align:left;}" & _
-                         ".tdQuote {padding-left:5px;vertical-align:top;}" & _
-                         ".trLeft {padding-left:5px;font-weight:bold;} " & _
-                         ".trCenter {font-weight:bold;text-align:center;}" & _
-                         ".trRight {padding-right:5px;font-weight:bold;text-align:right;} " & _
-                         ".trIndent {padding-left:79px;font-weight:bold;}" & _
-                         ".tdLeft {padding-left:5px;} " & _
-                         ".tdCenter {text-align:center;} " & _
-                         ".tdRight {padding-right:5px;text-align:right;} " & _
-                         "--></style></head>")
+        stream.WriteLine(CSTRING_HTML_TOP)
+        stream.WriteLine(CSTRING_HTML_CSS)
 
         stream.WriteLine(CSTRING_HTML_BODY)
 
         ' The invoice table has five columns: 178.39 + 2 × 177.59 + 157.87 + 19.73 = 711.17pt,
         ' which is the table width. Every colspan = '5' row below spans all of them.
-        stream.WriteLine("<div>" & _
-                         "<table align=" & Chr(34) & "center" & Chr(34) & " cellpadding='0' cellspacing='0' style='width:711.17pt; table-layout:fixed;'>" & _
-                         "<col style ='width:178.39pt;'>" & _
-                         "<col span='2' style ='width:177.59pt;'>" & _
-                         "<col style ='width:157.87pt;'>" & _
-                         "<col style ='width:19.73pt;'>" & _
-                         "<tr style='height:13.84pt;'></tr>")
+        stream.WriteLine(CSTRING_HTML_TABLE_DOKLAD)
 
         'Číslo faktury a dodavatel
         stream.WriteLine("<tr style='height:13.84pt;'>" & _
@@ -499,9 +436,9 @@ Partial Public Class frmMain
         ' auxiliary-work phrase, and Exit For keeps it from being added more than once.
         For i = 91 To 100
 
-            Dim pzWork As CWork = m_pRevize.Cenik.Works.Item(i)
+            Dim pWork As CWork = m_pRevize.Cenik.Works.Item(i)
 
-            If pzWork.IsRelevant = True Then
+            If pWork.IsRelevant = True Then
                 pText += " plus pomocné práce"
                 Exit For
             End If
@@ -511,9 +448,9 @@ Partial Public Class frmMain
         ' can appear.
         For i = 101 To 110
 
-            Dim pzWork As CWork = m_pRevize.Cenik.Works.Item(i)
+            Dim pWork As CWork = m_pRevize.Cenik.Works.Item(i)
 
-            If pzWork.IsRelevant = True Then
+            If pWork.IsRelevant = True Then
                 pText += " a materiál. "
                 Exit For
             End If
@@ -565,22 +502,7 @@ Partial Public Class frmMain
 
         ' The empty rows are fixed-height spacers that leave room for the stamp and signature
         ' above the dotted line.
-        stream.WriteLine("<tr style='height:58.26pt;'>" & _
-                         "</tr>" & _
-                         "<tr style='height:58.26pt;'>" & _
-                         "</tr>" & _
-                         "<tr style='height:13.84pt;'>" & _
-                         "<td class='tdLeft'></td>" & _
-                         "<td Class='tdCenter' colspan = '2' rowspan ='1'>.....................................................................</td>" & _
-                         "</tr>" & _
-                         "<tr style='height:13.84pt;'>" & _
-                         "</tr>" & _
-                         "<tr style='height:13.84pt;'>" & _
-                         "<td class='tdLeft'></td> " & _
-                         "<td class='tdCenter' colspan = '2' rowspan ='1'>Razítko a podpis</td>" & _
-                         "</tr>" & _
-                         "<tr style='height:13.84pt;'>" & _
-                         "</tr></table></div></body></html>")
+        stream.WriteLine(CSTRING_HTML_DOKLAD_FOOTER)
 
         ' This loads the invoice the same way as the billing statement: the browser renders the
         ' string asynchronously, and the writer is closed afterwards.
