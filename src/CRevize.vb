@@ -336,7 +336,7 @@ Public Class CRevize
         WriteToCipherFile(strText, strFile, CSTRING_PASSWORD_FILE)
         osw.Close()
 
-        ' Every path through the shown code returns True.
+        ' Every path through this function returns True.
         Return True
     End Function
     ''' <summary>
