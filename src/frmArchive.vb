@@ -38,20 +38,10 @@ Public Class frmArchive
 
                 For Each tmpDataRow As DataGridViewRow In Me.dataView.Rows
 
-                    If (Me.m_pNewMode) Then
+                    If (IO.Path.GetFileName(Me.dlgOpen.FileNames(i)).Equals(tmpDataRow.Cells(0).Value)) Then
 
-                        If (IO.Path.GetFileName(Me.dlgOpen.FileNames(i)).Equals(tmpDataRow.Cells(0).Value)) Then
-
-                            tmpFileExistInArchive = True
-                            GoTo pkrDownToFileExistsInArchiveOrNot
-                        End If
-                    Else
-
-                        If (IO.Path.GetFileName(Me.dlgOpen.FileNames(i)).Equals(tmpDataRow.Cells(0).Value)) Then
-
-                            tmpFileExistInArchive = True
-                            GoTo pkrDownToFileExistsInArchiveOrNot
-                        End If
+                        tmpFileExistInArchive = True
+                        GoTo pkrDownToFileExistsInArchiveOrNot
                     End If
                 Next
 pkrDownToFileExistsInArchiveOrNot:
