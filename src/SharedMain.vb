@@ -57,8 +57,8 @@ Module SharedMain
     Public Const CSTRING_FAKTURA_BASE As String = "Fakturujeme vám za elektrorevizi objektu "
     Public Const CSTRING_FAKTURA_BASE_1 As String = " v oddobí od "
     Public Const CSTRING_FAKTURA_BASE_2 As String = " do "
-    Public Const CSTRING_FAKTURA_ADD_WORK As String = " plus pomocné práce "
-    Public Const CSTRING_FAKTURA_ADD_MAT As String = "a materiál. "
+    Public Const CSTRING_FAKTURA_ADD_WORK As String = " plus pomocné práce"
+    Public Const CSTRING_FAKTURA_ADD_MAT As String = " a materiál. "
 
 #Region "REGISTRY"
     Public Const CSTRING_REGISTRY_KEY As String = "Software\Example Company\Revizní ceník 2016"

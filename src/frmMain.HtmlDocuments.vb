@@ -439,7 +439,7 @@ Partial Public Class frmMain
             Dim pWork As CWork = m_pRevize.Cenik.Works.Item(i)
 
             If pWork.IsRelevant = True Then
-                pText += " plus pomocné práce"
+                pText += CSTRING_FAKTURA_ADD_WORK
                 Exit For
             End If
         Next
@@ -451,7 +451,7 @@ Partial Public Class frmMain
             Dim pWork As CWork = m_pRevize.Cenik.Works.Item(i)
 
             If pWork.IsRelevant = True Then
-                pText += " a materiál. "
+                pText += CSTRING_FAKTURA_ADD_MAT
                 Exit For
             End If
         Next
